@@ -1,0 +1,4 @@
+Partial Public Class Wizzard
+    Inherits System.Windows.Forms.Form
+
+End Class

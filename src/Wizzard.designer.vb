@@ -1,0 +1,59 @@
+Partial Class Wizzard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StateS4Set As System.Windows.Forms.Label
+    Friend WithEvents StateBackup As System.Windows.Forms.Label
+    Friend WithEvents fmcb01 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb02 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb03 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb04 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb05 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb08 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb07 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb06 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb12 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb11 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb10 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb09 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb16 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb15 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb14 As System.Windows.Forms.CheckBox
+    Friend WithEvents fmcb13 As System.Windows.Forms.CheckBox
+    Friend WithEvents lbselectnone As System.Windows.Forms.Button
+    Friend WithEvents lbselectall As System.Windows.Forms.Button
+    Friend WithEvents Button30 As System.Windows.Forms.Button
+    Friend WithEvents fmElSerie1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents fmElSerie2 As System.Windows.Forms.TextBox
+    Friend WithEvents fmElSerie3 As System.Windows.Forms.TextBox
+    Friend WithEvents fmElSerie4 As System.Windows.Forms.TextBox
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+    Friend WithEvents fmSmartcode As System.Windows.Forms.TextBox
+    Friend WithEvents StateLCDGain As System.Windows.Forms.Label
+    Friend WithEvents SetLCDGain As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents fmLCDGain As System.Windows.Forms.NumericUpDown
+    Friend WithEvents StateGMRType As System.Windows.Forms.Label
+    Friend WithEvents SetGMRType As System.Windows.Forms.Button
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents fmGMRType As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents fmFUnr As System.Windows.Forms.NumericUpDown
+    Friend WithEvents StateAntriebsnr As System.Windows.Forms.Label
+    Friend WithEvents SetAntriebsnr As System.Windows.Forms.Button
+    Friend WithEvents fmAntriebsnr As System.Windows.Forms.NumericUpDown
+    Friend WithEvents StateFUnr As System.Windows.Forms.Label
+    Friend WithEvents SetFUnr As System.Windows.Forms.Button
+    Friend WithEvents Button32 As System.Windows.Forms.Button
+    Friend WithEvents StateProjekt As System.Windows.Forms.Label
+    Friend WithEvents SetProjekt As System.Windows.Forms.Button
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents fmProjekt As System.Windows.Forms.ComboBox
+    Friend WithEvents lbKKS As System.Windows.Forms.Label
+    Friend WithEvents fmKKS As System.Windows.Forms.TextBox
+    Friend WithEvents StateKKS As System.Windows.Forms.Label
+    Friend WithEvents SetKKS As System.Windows.Forms.Button
+    Friend WithEvents fmProjektSub As System.Windows.Forms.ComboBox
+
+End Class
