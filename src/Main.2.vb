@@ -458,6 +458,7 @@ Partial Public Class Main
         mySystemParameter3Visible = Mid(binCode, 29, 1)
         mySystemParameter4Visible = Mid(binCode, 27, 1)
         myHistoryFullVisible = Mid(binCode, 4, 1)
+        fmHistory.HistoryFull = (myHistoryFullVisible = 1)
         myParameterListVisible = Mid(binCode, 8, 1)
         myWizzardVisible = Mid(binCode, 7, 1)
         myFabNoVisible = Mid(binCode, 11, 1)

@@ -107,7 +107,7 @@ Partial Public Class Main
         ' and idle 2 give 3 + 2 * 16 = 35. This only splits back correctly while operation stays
         ' below 16.
         pL(85, Spalte) = (Val(fmSmart.fmLUXOperation.SelectedValue) + Val(fmSmart.fmLUXIdle.SelectedValue) * 16)
-        pL(86, Spalte) = fmSmart.fmBereitVerz.Text
+        pL(86, Spalte) = fmSmart.fmBereitVerz.Text * 10
         pL(87, Spalte) = fmSmart.fmProjekt.Value
         pL(88, Spalte) = fmSmart.fmProjektSub.Value
         pL(89, Spalte) = fmSmart.fmFailSafeUnit.SelectedValue

@@ -623,6 +623,7 @@ fm22ok:
                 fmTranferWizzard.fmCW22Progress.Visible = False
                 fmTranferWizzard.fmTimerStatus.Text = "2.2-OK"
                 MainTimer1.Interval = 150
+                result = IRDAComPortClose()
                 fmTranferWizzard.Close()
             End If
             Exit Sub
@@ -630,13 +631,15 @@ fm22ok:
         Exit Sub
 
 Err:
-        fmTranferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
-        fmTranferWizzard.lbCW21Text6.Text = ""
 Err2:
-        fmTranferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
-        fmTranferWizzard.lbCW22Text8.Text = ""
-        fmTranferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
-        fmTranferWizzard.lbCW22Text8.Text = ""
+        ' Each flow goes back to its own checkKomm and clears its own identification text.
+        If Strings.Left(fmTranferWizzard.fmTimerStatus.Text, 3) = "2.1" Then
+            fmTranferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
+            fmTranferWizzard.lbCW21Text6.Text = ""
+        Else
+            fmTranferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
+            fmTranferWizzard.lbCW22Text7.Text = ""
+        End If
         ' The count at the time of failure is kept in fmIrdaError before the count is reset.
         fmTranferWizzard.fmIrdaError.Text = Format(TransferCount, "0")
         TransferCount = 0

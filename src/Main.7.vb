@@ -171,13 +171,13 @@ Partial Public Class Main
             e.Graphics.DrawString(myResourceProgram.GetString("lbRamp"), myFont, myBrush, myStartPositionLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat) 'header of table
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbRampOrt"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Format(pL(24, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(279, 1)), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Format(pL(24, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(297, 1)), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbRampFern"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Format(pL(25, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(279, 1)), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Format(pL(25, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(297, 1)), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbRampNot"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Format(pL(26, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(279, 1)), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Format(pL(26, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(297, 1)), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPassword"), myFont, myBrush, myStartPositionLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat) 'header of table
@@ -190,7 +190,7 @@ Partial Public Class Main
             e.Graphics.DrawString((ConvPasswordParamToForm(pL(18, 1)) + IIf(pL(18, 1) = 0, " (" & myResourceProgram.GetString("lbnoPassword") & ")", "")), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbsPasswort"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString((ConvPasswordParamToForm(pL(17, 1)) + IIf(pL(18, 1) = 0, " (" & myResourceProgram.GetString("lbnoPassword") & ")", "")), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString((ConvPasswordParamToForm(pL(17, 1)) + IIf(pL(17, 1) = 0, " (" & myResourceProgram.GetString("lbnoPassword") & ")", "")), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPosition"), myFont, myBrush, myStartPositionLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat) 'header of table
@@ -379,19 +379,19 @@ Partial Public Class Main
             e.Graphics.DrawString(myResourceProgram.GetString("lbPIDcontroller"), myFont, myBrush, myStartPositionLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat) 'header of table
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbFunction"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Choose(pL(276, 1) + 1, myResourceProgram.GetString("PIDConfig0"), myResourceProgram.GetString("PIDConfig1"), myResourceProgram.GetString("PIDConfig2")), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Choose(pL(287, 1) + 1, myResourceProgram.GetString("PIDConfig0"), myResourceProgram.GetString("PIDConfig1"), myResourceProgram.GetString("PIDConfig2")), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("fmBoolPIDSollExt"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Choose(pL(13, 1) + 1, myResourceProgram.GetString("lbFalse"), myResourceProgram.GetString("lbTrue")), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Choose(pL(285, 1) + 1, myResourceProgram.GetString("lbFalse"), myResourceProgram.GetString("lbTrue")), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPIDSollFix"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Format(pL(271, 1) / 100, "0.00") & " mA", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Format(pL(288, 1) / 10, "0.0") & " %", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPID20mAAnf"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Format(pL(270, 1) / 100, "0.00") & " mA", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Format(pL(280, 1) / 100, "0.00") & " mA", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPID20mAEnd"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Format(pL(271, 1) / 100, "0.00") & " mA", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Format(pL(281, 1) / 100, "0.00") & " mA", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPIDExtIstAnf"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             ' The stored value is in tenths of a degree Celsius. Example: 1255 prints as "125.5
@@ -402,16 +402,16 @@ Partial Public Class Main
             e.Graphics.DrawString(Format(pL(268, 1) / 10, "0.0") & " °C", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPIDP"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Format(pL(272, 1) / 10, "0.0") & " %", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Format(ConvParamToForm(pL(282, 1)) / 100, "0.00") & " %", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPIDI"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Format(pL(273, 1), "0") & " %", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Format(pL(283, 1) / 10, "0.0") & " %", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPIDD"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Format(pL(274, 1), "0") & " %", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Format(pL(284, 1) / 10, "0.0") & " %", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPIDS"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Format(pL(279, 1), "0") & " %", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Format(pL(279, 1) / 10, "0.0") & " %", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPIDPer2"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             e.Graphics.DrawString(Format(pL(278, 1) / 10, "0.0") & " s", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
@@ -420,7 +420,7 @@ Partial Public Class Main
             e.Graphics.DrawString(Format(pL(269, 1) / 10, "0.0") & " s", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbBoolPIDUeber"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
-            e.Graphics.DrawString(Choose(pL(274, 1) + 1, myResourceProgram.GetString("SollConfig0"), myResourceProgram.GetString("SollConfig1"), myResourceProgram.GetString("SollConfig2"), myResourceProgram.GetString("SollConfig3"), myResourceProgram.GetString("SollConfig4")), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
+            e.Graphics.DrawString(Choose(pL(286, 1) + 1, myResourceProgram.GetString("SollConfig0"), myResourceProgram.GetString("SollConfig1"), myResourceProgram.GetString("SollConfig2"), myResourceProgram.GetString("SollConfig3"), myResourceProgram.GetString("SollConfig4")), myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             mySrcIndex = mySrcIndex + 1
             e.Graphics.DrawString(myResourceProgram.GetString("lbPID20mAKorr"), myFont, myBrush, myStartPositionValueLeft, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)
             e.Graphics.DrawString(Format(ConvParamToForm(pL(289, 1)) / 100, "0.00") & " %", myFont, myBrush, myStartPositionValueRight, myStartPositionTopHead + mySrcIndex * mySizeLine, myStringFormat)

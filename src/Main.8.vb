@@ -364,8 +364,8 @@ Partial Public Class Main
 #End Region
 
 
-    Private Sub mMaxauto_Click(sender As Object, e As EventArgs) Handles mMaxauto.Click
-        Dim fmMaxauto As New MaxautoWizzard()
+    Private Sub mMaxauto_Click(sender As Object, e As EventArgs) Handles mMaxauto.Click, mWizzard.Click
+        Dim fmMaxauto As New Wizzard()
 
         ' The wizard gets port and path through its own text boxes before it is shown modally.
         fmMaxauto.fmmyCom.Text = myCOM
@@ -373,13 +373,26 @@ Partial Public Class Main
         fmMaxauto.ShowDialog()
     End Sub
 
-    Private Sub mCheckCom_Click(sender As Object, e As EventArgs)
+    Private Sub mCheckCom_Click(sender As Object, e As EventArgs) Handles mOptions.Click
         Dim fmSetPara As New SetPara()
 
         ' Port and path go to the default SetPara instance, the same one shown below.
         My.Forms.SetPara.fmSPmyCom.Text = myCOM
         My.Forms.SetPara.mySPStandardPath.Text = myStandardPath
-        My.Forms.SetPara.ShowDialog()
+        My.Forms.SetPara.fmSPCommSpeed.Value = myCommSpeed
+        My.Forms.SetPara.fmSPLogfile.Checked = (myLogfile = 1)
+        My.Forms.SetPara.fmSPBluetooth.Checked = comm.BTActive
+        If My.Forms.SetPara.ShowDialog() = DialogResult.OK Then
+            myCOM = My.Forms.SetPara.fmSPmyCom.Text
+            myStandardPath = My.Forms.SetPara.mySPStandardPath.Text
+            myCommSpeed = My.Forms.SetPara.fmSPCommSpeed.Value
+            myLogfile = Math.Abs(CInt(My.Forms.SetPara.fmSPLogfile.Checked))
+            comm.BTActive = My.Forms.SetPara.fmSPBluetooth.Checked
+            CreateIniFile()
+            SetCommSpeed()
+            fmInfo.fmComPort.Text = myCOM
+            fmHistory.fmComPort.Text = myCOM
+        End If
 
     End Sub
 

@@ -16,7 +16,6 @@ Partial Public Class Main
 
             VerID(i) = 0
             i += 1
-            i += 1
 
         Loop While (i <= 100)
 

@@ -12,6 +12,7 @@ Partial Public Class Main
     Friend WithEvents mFile As System.Windows.Forms.MenuItem
     Friend WithEvents mCysaria As System.Windows.Forms.MenuItem
     Friend WithEvents mLang5 As System.Windows.Forms.MenuItem
+    Friend WithEvents mMaxauto As System.Windows.Forms.MenuItem
 
 
     ''' <summary>

@@ -49,7 +49,7 @@ Partial Public Class Wizzard
     Private Sub fmDrehmoKalibLinks_ValueChanged(sender As Object, e As EventArgs) Handles fmDrehmoKalibLinks.ValueChanged
         ' The reverse scaling: 1.25 in the field sets the bar to 125. A result outside the bar's
         ' Minimum to Maximum makes TrackBar throw ArgumentOutOfRangeException.
-        TrackBar1.Value = CDbl(fmDrehmoKalibLinks.Text) * 100
+        TrackBar1.Value = fmDrehmoKalibLinks.Value * 100
     End Sub
 
     Private Sub SetDELCal_Click(sender As Object, e As EventArgs) Handles SetDELCal.Click

@@ -427,7 +427,7 @@ ErrorGetP:
     Private Sub fmDrehmoKalibRechts_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fmDrehmoKalibRechts.ValueChanged
         ' This is the reverse of the division by 100 on read, so 1.25 becomes 125. A value
         ' outside the TrackBar's range throws ArgumentOutOfRangeException.
-        TrackBar2.Value = fmDrehmoKalibRechts.Text * 100
+        TrackBar2.Value = fmDrehmoKalibRechts.Value * 100
     End Sub
 
 End Class

@@ -1,11 +1,6 @@
 Partial Public Class Wizzard
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' This array is Nothing until a ReDim sizes it. An array with zero elements is not Nothing, so
-    ''' code that tests for "no entries" must handle both cases.
-    ''' </summary>
-    Dim pL() As Integer '(Panelnummer,Listnummer)
 
     Dim ShortID As Integer
     Dim LongID As Integer

@@ -1,0 +1,3 @@
+' Only anchors the string resources Dictionary.resx (SMARTTOOL.Dictionary) for ResourceManager(GetType(Dictionary)).
+Public Class Dictionary
+End Class
