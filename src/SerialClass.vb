@@ -621,6 +621,17 @@ Class serialClass
 
     End Function
 
+    ' Reopens the port after a failed read. A failed read inside the reopen's own TestConnection
+    ' does not reopen again, so a port that stays silent ends in Err instead of an endless chain
+    ' of reopens.
+    Private refreshing As Boolean = False
+    Private Sub PortRefresh()
+        If refreshing Then Return
+        refreshing = True
+        OpenPortIrda(ComPort.PortName)
+        refreshing = False
+    End Sub
+
     Private Function SingleProtocol(ByRef frame As protocol) As errorCodes
         Dim i As Integer
         Dim readFlag As Integer
@@ -680,7 +691,7 @@ Class serialClass
                     Main.LogfileWrite("Start PortRefresh")
                     ' Reopening runs the whole IrDA handshake again, TestConnection included,
                     ' before Err sends FullProtocol into its next try.
-                    OpenPortIrda(ComPort.PortName)
+                    PortRefresh()
                     Return errorCodes.Err
                 End Try
                 i2 = 0
@@ -713,7 +724,7 @@ Class serialClass
             Catch ex As Exception
                 Main.LogfileWrite("Read1.Exception:" + ex.ToString + "BytesRead:" + bytesRead.ToString + " ComportState: " + ComPort.IsOpen.ToString)
                 Main.LogfileWrite("Start PortRefresh")
-                OpenPortIrda(ComPort.PortName)
+                PortRefresh()
                 Return errorCodes.Err
             End Try
             i2 = 0

@@ -41,12 +41,13 @@ Partial Public Class Wizzard
 
     ''' <summary>
     ''' Smartcode Low in die 16 Kästchen: fmcb01 = 0x0001 (Zeichen 16) bis fmcb16 = 0x8000 (Zeichen 1).
+    ''' Gelesen wird der angezeigte Text, den Button27 setzt und SetSmartcode sendet.
     ''' </summary>
     Private Sub SmartcodeValuechange()
         Dim cb() As CheckBox = SmartcodeBoxes()
         SmartCodeUpdate = 1
         For n As Integer = 0 To 15
-            cb(n).Checked = (Mid(Main.ConvertDecimalToBinaryDouble(fmSmartcodeLow.Value), 16 - n, 1) = "1")
+            cb(n).Checked = (Mid(Main.ConvertDecimalToBinaryDouble(Val(fmSmartcodeLow.Text)), 16 - n, 1) = "1")
         Next
         SmartCodeUpdate = 0
     End Sub

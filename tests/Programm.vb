@@ -3,7 +3,16 @@
 ' Zugriff auf das Programm, wie es sich selbst zusammensetzt: Main ist die My.Forms-Standardinstanz.
 Public Module Programm
 
+    Private Gestartet As Boolean
+
     Public Function Hauptfenster() As Main
+        If Not Gestartet Then
+            Gestartet = True
+            ' Erster Start ohne Start-Assistent, Port des Ersatzantriebs
+            Dim Ordner As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+            IO.Directory.CreateDirectory(Ordner)
+            IO.File.WriteAllText(IO.Path.Combine(Ordner, "SMART.INI"), "showWizzard=0" & vbLf & "COM=" & Ersatzantrieb.Port & vbLf)
+        End If
         Dim m As Main = Global.SMARTTOOL.My.MyProject.Forms.Main
         If Not m.Visible Then m.Show()
         Application.DoEvents()
@@ -21,6 +30,21 @@ Public Module Programm
     Public Function Aufruf(ByVal Ziel As Object, ByVal Name As String, ByVal ParamArray Argumente() As Object) As Object
         Return Ziel.GetType().GetMethod(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(Ziel, Argumente)
     End Function
+
+    ' Führt Aktion aus, sobald ein Fenster dieses Typs oder Titels offen ist (modale Dialoge des Programms)
+    Public Sub BeiFenster(ByVal Typ As String, ByVal Aktion As Action(Of Form))
+        Dim Uhr As New Timer With {.Interval = 50}
+        AddHandler Uhr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms
+                                     If (f.GetType().Name = Typ OrElse f.Text = Typ) AndAlso f.Visible Then
+                                         Uhr.Stop()
+                                         Aktion(f)
+                                         Exit For
+                                     End If
+                                 Next
+                             End Sub
+        Uhr.Start()
+    End Sub
 
     ' Parametertabelle des Ersatzantriebs (stubs/Actuator/parameters.dat)
     Public Function Ersatzparameter() As Integer()

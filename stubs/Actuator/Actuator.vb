@@ -56,8 +56,13 @@ Module Program
         Port.Parity = Parity.None
         Port.Handshake = Handshake.None
         Port.Open()
+        Port.DiscardInBuffer() 'frames left on the pty from an earlier session get no answer
         Console.WriteLine("ready " & portName & If(BTActive, " bluetooth", " irda") & " switch " & SwitchPos)
-        Serve()
+        Try
+            Serve()
+        Catch ex As System.IO.IOException
+            Console.WriteLine("link closed") 'socat stopped
+        End Try
         Return 0
     End Function
 

@@ -67,7 +67,7 @@ int poll(struct pollfd *fds, nfds_t nfds, int timeout)
 
     if (!real_poll)
         real_poll = (int (*)(struct pollfd *, nfds_t, int))dlsym(RTLD_NEXT, "poll");
-    if (fd >= 0 && fd < MAXFD && empty[fd] == 1 && (fds[0].events & POLLIN)) {
+    if (fd >= 0 && fd < MAXFD && empty[fd] == 1 && (fds[0].events & POLLIN) && isatty(fd)) {
         empty[fd] = 2;
         wait_ms[fd] = timeout;
         fds[0].revents = POLLIN;
@@ -85,7 +85,7 @@ ssize_t read(int fd, void *buf, size_t count)
     if (!real_read)
         real_read = (ssize_t (*)(int, void *, size_t))dlsym(RTLD_NEXT, "read");
     if (fd >= 0 && fd < MAXFD && empty[fd]) {
-        int answered = empty[fd] == 2;
+        int answered = empty[fd] == 2 && isatty(fd);
         empty[fd] = 0;
         if (answered && count == 0)
             return 0;
