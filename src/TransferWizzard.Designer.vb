@@ -20,6 +20,7 @@ Partial Class TransferWizzard
     Friend WithEvents lbCW20Text1 As System.Windows.Forms.Label
     Friend WithEvents bCW20Read As System.Windows.Forms.Button
     Friend WithEvents bCW20Write As System.Windows.Forms.Button
+    Friend WithEvents bCW20File As System.Windows.Forms.Button
     Friend WithEvents lbCW21Title As System.Windows.Forms.Label
     Friend WithEvents fmCW21OK1 As System.Windows.Forms.PictureBox
     Friend WithEvents lbCW21Text2 As System.Windows.Forms.Label
@@ -74,6 +75,7 @@ Partial Class TransferWizzard
         Me.lbCW20Text1 = New System.Windows.Forms.Label
         Me.bCW20Read = New System.Windows.Forms.Button
         Me.bCW20Write = New System.Windows.Forms.Button
+        Me.bCW20File = New System.Windows.Forms.Button
         Me.lbCW21Title = New System.Windows.Forms.Label
         Me.fmCW21OK1 = New System.Windows.Forms.PictureBox
         Me.lbCW21Text2 = New System.Windows.Forms.Label
@@ -126,6 +128,7 @@ Partial Class TransferWizzard
         Me.pCW20.Controls.Add(Me.lbCW20Text1)
         Me.pCW20.Controls.Add(Me.bCW20Read)
         Me.pCW20.Controls.Add(Me.bCW20Write)
+        Me.pCW20.Controls.Add(Me.bCW20File)
         Me.pCW20.Location = New System.Drawing.Point(0, 0)
         Me.pCW20.Name = "pCW20"
         Me.pCW20.Size = New System.Drawing.Size(548, 396)
@@ -202,6 +205,13 @@ Partial Class TransferWizzard
         Me.bCW20Write.Name = "bCW20Write"
         Me.bCW20Write.Size = New System.Drawing.Size(320, 30)
         Me.bCW20Write.TabIndex = 5
+        '
+        'bCW20File
+        '
+        Me.bCW20File.Location = New System.Drawing.Point(40, 136)
+        Me.bCW20File.Name = "bCW20File"
+        Me.bCW20File.Size = New System.Drawing.Size(320, 30)
+        Me.bCW20File.TabIndex = 6
         '
         'lbCW21Title
         '

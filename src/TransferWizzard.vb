@@ -8,6 +8,7 @@ Partial Public Class TransferWizzard
         lbCW20Text1.Text = rm.GetString("lbTWChoice")
         bCW20Read.Text = rm.GetString("mLoadParameter")
         bCW20Write.Text = rm.GetString("mSafeParameter")
+        bCW20File.Text = rm.GetString("lbTWFromFile")
         lbCW21Title.Text = Replace(rm.GetString("mLoadParameter"), "&", "")
         lbCW22Title.Text = Replace(rm.GetString("mSafeParameter"), "&", "")
         lbCW21Text2.Text = rm.GetString("lbTWOpenPort")
@@ -112,6 +113,16 @@ Partial Public Class TransferWizzard
     Private Sub bCW20Write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW20Write.Click
         fmTimerStatus.Text = "2.2-openFile"
         Seite()
+    End Sub
+
+    ' 2.2 aus einer .dat-Datei: sie wird in die Spalte fmSpalte gelesen (Main.ParameterFromDisk)
+    Private Sub bCW20File_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW20File.Click
+        Dim OpenTextDialog As New OpenFileDialog
+        OpenTextDialog.Filter = "SMART Dat File (*.dat)|*.dat"
+        If OpenTextDialog.ShowDialog = DialogResult.OK AndAlso Main.ParameterFromDisk(OpenTextDialog.FileName, fmSpalte.Text) Then
+            bCW20Write_Click(sender, e)
+            fmCW22OK1.Visible = True
+        End If
     End Sub
 
     ' Abbruch: ein gesperrter Abort-Knopf ist das Signal, das MainTimer1_Tick liest

@@ -12,7 +12,13 @@ DIR=${ACTUATOR_DIR:-/tmp/smarttool-actuator}
 mkdir -p "$DIR"
 
 stop() {
-    [ -f "$DIR/pids" ] && kill $(cat "$DIR/pids") 2>/dev/null || true
+    if [ -f "$DIR/pids" ]; then
+        kill $(cat "$DIR/pids") 2>/dev/null || true
+        # socat removes its links when it ends: wait, so that it cannot remove those of a new start
+        for p in $(cat "$DIR/pids"); do
+            for i in $(seq 100); do kill -0 "$p" 2>/dev/null || break; sleep 0.05; done
+        done
+    fi
     rm -f "$DIR/pids"
 }
 if [ "$1" = "--stop" ]; then stop; exit 0; fi

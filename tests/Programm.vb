@@ -31,19 +31,27 @@ Public Module Programm
         Return Ziel.GetType().GetMethod(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(Ziel, Argumente)
     End Function
 
-    ' Führt Aktion aus, sobald ein Fenster dieses Typs oder Titels offen ist (modale Dialoge des Programms)
-    Public Sub BeiFenster(ByVal Typ As String, ByVal Aktion As Action(Of Form))
+    ' Führt Aktion einmal aus, sobald die Bedingung gilt (prüft alle 50 ms, auch während modaler Dialoge)
+    Public Function Sobald(ByVal Bedingung As Func(Of Boolean), ByVal Aktion As Action) As Timer
         Dim Uhr As New Timer With {.Interval = 50}
         AddHandler Uhr.Tick, Sub()
-                                 For Each f As Form In Application.OpenForms
-                                     If (f.GetType().Name = Typ OrElse f.Text = Typ) AndAlso f.Visible Then
-                                         Uhr.Stop()
-                                         Aktion(f)
-                                         Exit For
-                                     End If
-                                 Next
+                                 If Bedingung() Then
+                                     Uhr.Stop()
+                                     Aktion()
+                                 End If
                              End Sub
         Uhr.Start()
+        Return Uhr
+    End Function
+
+    ' Das offene Fenster dieses Typs oder Titels, sonst Nothing
+    Public Function Fenster(ByVal Typ As String) As Form
+        Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) (f.GetType().Name = Typ OrElse f.Text = Typ) AndAlso f.Visible)
+    End Function
+
+    ' Führt Aktion aus, sobald ein Fenster dieses Typs oder Titels offen ist (modale Dialoge des Programms)
+    Public Sub BeiFenster(ByVal Typ As String, ByVal Aktion As Action(Of Form))
+        Sobald(Function() Fenster(Typ) IsNot Nothing, Sub() Aktion(Fenster(Typ)))
     End Sub
 
     ' Parametertabelle des Ersatzantriebs (stubs/Actuator/parameters.dat)
