@@ -299,8 +299,8 @@ Partial Public Class Main
         fmStatus.MdiParent = Me
         fmHistory.MdiParent = Me
         fmInfo.MdiParent = Me
-        fmSmart.Show()
         fmStatus.Show()
+        fmSmart.Show()
         fmHistory.Show()
         fmInfo.Show()
         fmSmart.Location = New Point(xSmart, ySmart)
