@@ -8,11 +8,7 @@ Public Class DateiTests
     Public Sub SpeichernUndOeffnenStellenParameterUndFirmwareWiederHer()
         Dim m As Main = Hauptfenster()
         Dim smart As Smart = Feld(m, "fmSmart")
-        Dim Werte() As Integer = Ersatzparameter()
-        For n As Integer = 0 To 300
-            m.pL(n, 1) = Werte(n)
-        Next
-        Aufruf(m, "ParameterToForm", 1)
+        Dim Werte() As Integer = FormularMitErsatzparametern(m)
         smart.fmBoostAUF.Text = "77"
         smart.fmFirmware.Text = "1450"
         FeldSetzen(m, "myFileName", Datei("save"))

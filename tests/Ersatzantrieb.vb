@@ -18,7 +18,8 @@ Public Module Ersatzantrieb
     End Function
 
     Private Sub Skript(ByVal Argumente As String)
-        Using p As Process = Process.Start(New ProcessStartInfo("bash", IO.Path.Combine(Projekt(), "stubs", "start-actuator.sh") & " " & Argumente) With {.UseShellExecute = False})
+        Using p As Process = Process.Start(New ProcessStartInfo("bash", IO.Path.Combine(Projekt(), "stubs", "start-actuator.sh") & " " & Argumente) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            p.StandardOutput.ReadToEnd()
             p.WaitForExit()
         End Using
     End Sub

@@ -54,6 +54,16 @@ Public Module Programm
         Sobald(Function() Fenster(Typ) IsNot Nothing, Sub() Aktion(Fenster(Typ)))
     End Sub
 
+    ' Zeigt die Parametertabelle des Ersatzantriebs im Formular (Spalte 1)
+    Public Function FormularMitErsatzparametern(ByVal m As Main) As Integer()
+        Dim Werte() As Integer = Ersatzparameter()
+        For n As Integer = 0 To 300
+            m.pL(n, 1) = Werte(n)
+        Next
+        Aufruf(m, "ParameterToForm", 1)
+        Return Werte
+    End Function
+
     ' Parametertabelle des Ersatzantriebs (stubs/Actuator/parameters.dat)
     Public Function Ersatzparameter() As Integer()
         Dim Werte(300) As Integer

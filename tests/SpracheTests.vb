@@ -4,11 +4,7 @@ Public Class SpracheTests
     Public Sub JedeSpracheBeschriftetMenueUndFormularUndLaesstDieWerte()
         Dim m As Main = Hauptfenster()
         Dim smart As Smart = Feld(m, "fmSmart")
-        Dim Werte() As Integer = Ersatzparameter()
-        For n As Integer = 0 To 300
-            m.pL(n, 1) = Werte(n)
-        Next
-        Aufruf(m, "ParameterToForm", 1)
+        Dim Werte() As Integer = FormularMitErsatzparametern(m)
         For Each Sprache In {Tuple.Create(m.mLang1, "&Datei", "Drehmoment"), Tuple.Create(m.mLang3, "&Soubor", "Moment"),
                              Tuple.Create(m.mLang4, "&Archivo", "Par"), Tuple.Create(m.mLang5, "&Fájl", "Nyomaték"),
                              Tuple.Create(m.mLang2, "&File", "Torque")}
