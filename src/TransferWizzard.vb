@@ -134,9 +134,8 @@ Partial Public Class TransferWizzard
         bCW22Abort.Enabled = False
     End Sub
 
-    ' Schreiben starten (wie Main.6.vb im Listenmodus), nur aus "2.2-OK"
+    ' Schreiben starten (wie Main.6.vb im Listenmodus)
     Private Sub bCW22Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW22Save.Click
-        If fmTimerStatus.Text <> "2.2-OK" Then Exit Sub
         bCW22Abort.Visible = True
         bCW22Abort.Enabled = True
         fmCW22Progress.Visible = True
