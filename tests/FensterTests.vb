@@ -4,34 +4,30 @@ Public Class FensterTests
         Return IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "SMART.INI"))
     End Function
 
+    ' Extras > Optionen mit Port und Geschwindigkeit, bestätigt mit OK oder Abbrechen
+    Private Sub Optionen(ByVal m As Main, ByVal Port As String, ByVal Geschwindigkeit As Integer, ByVal OK As Boolean)
+        BeiFenster("SetPara", Sub(f)
+                                  Dim Dialog As SetPara = f
+                                  Dialog.fmSPmyCom.Text = Port
+                                  Dialog.fmSPCommSpeed.Value = Geschwindigkeit
+                                  If OK Then Dialog.fmOK.PerformClick() Else Dialog.fmCancel.PerformClick()
+                              End Sub)
+        m.mOptions.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub OptionenAendernDenPortFuerDenNaechstenStartAbbrechenAendertNichts()
         Dim m As Main = Hauptfenster()
         Dim Port As String = Feld(m, "myCOM")
-        BeiFenster("SetPara", Sub(f)
-                                  CType(f, SetPara).fmSPmyCom.Text = "/dev/ttyTEST"
-                                  CType(f, SetPara).fmSPCommSpeed.Value = 3
-                                  CType(f, SetPara).fmOK.PerformClick()
-                              End Sub)
-        m.mOptions.PerformClick()
+        Optionen(m, "/dev/ttyTEST", 3, True)
         Dim Neu As New Main()
         Assert.Equal("/dev/ttyTEST", Feld(Neu, "myCOM"))
         Assert.Equal(3, Feld(Neu, "myCommSpeed"))
         Neu.Dispose()
-        BeiFenster("SetPara", Sub(f)
-                                  CType(f, SetPara).fmSPmyCom.Text = Port
-                                  CType(f, SetPara).fmSPCommSpeed.Value = 2
-                                  CType(f, SetPara).fmCancel.PerformClick()
-                              End Sub)
-        m.mOptions.PerformClick()
+        Optionen(m, Port, 2, False)
         Assert.Equal("/dev/ttyTEST", Feld(m, "myCOM"))
         Assert.Contains("COM=/dev/ttyTEST", Einstellungen())
-        BeiFenster("SetPara", Sub(f)
-                                  CType(f, SetPara).fmSPmyCom.Text = Port
-                                  CType(f, SetPara).fmSPCommSpeed.Value = 2
-                                  CType(f, SetPara).fmOK.PerformClick()
-                              End Sub)
-        m.mOptions.PerformClick()
+        Optionen(m, Port, 2, True)
     End Sub
 
     <Fact>
