@@ -356,7 +356,8 @@ Partial Public Class Main
     ' Assistent: der Benutzer wählt 2.1 (Antrieb lesen) oder 2.2 (Formular oder .dat-Datei in den Antrieb schreiben)
     Private Sub mCustomerWizzard_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mCustomerWizzard.Click
         FormToParameter(1)
-        TransferWizzardRun("", 1, IIf(myCustomerWizzardTransferAllParameter = 1, "1", KundenParameter))
+        ' Wie jede Leseliste (mLoadParameterSingle_Click) beginnt die Liste mit Kennung, Seriencode und Antriebstyp
+        TransferWizzardRun("", 1, IIf(myCustomerWizzardTransferAllParameter = 1, "1", "020;021;024;025;026;027;028;029;030;048;049;058;059;097;098;099;297;" & KundenParameter))
         ParameterToForm(1)
     End Sub
 

@@ -44,6 +44,23 @@ Public Class TransferTests
         Assert.DoesNotContain("parameter 296 =", Protokoll())
     End Sub
 
+    ' Der Assistent liest Kennung und Seriencode mit: kein neuer Seriencode, Speichern gleich danach ist derselbe Antrieb (2.2)
+    <Fact>
+    Public Sub AssistentLiestOhneNeuenSeriencodeUndSpeichertInDenselbenAntrieb()
+        Sobald(Function() tw.bCW20Read.Visible, Sub() tw.bCW20Read.PerformClick())
+        m.mCustomerWizzard.PerformClick()
+        For Each n As Integer In {48, 49, 58, 59}
+            Assert.DoesNotContain("parameter " & n & " =", Protokoll())
+        Next
+        smart.fmfAufOrt.Value = smart.fmfAufOrt.Value + 1
+        Dim Art As String = Nothing
+        Sobald(Function() tw.bCW20Write.Visible, Sub() tw.bCW20Write.PerformClick())
+        Sobald(Function() tw.fmTimerStatus.Text = "2.2-Save", Sub() Art = tw.fmArt.Text)
+        m.mCustomerWizzard.PerformClick()
+        Assert.Equal("2.2", Art)
+        Assert.Contains("parameter 4 = " & Formular()(4), Protokoll())
+    End Sub
+
     <Fact>
     Public Sub EineSeiteLadenUndSpeichern()
         smart.Panel.SelectedTab = smart.TabPageSpeed
