@@ -207,14 +207,14 @@ Partial Public Class Main
     End Sub
 
     ' Liest eine .dat-Datei in Spalte Spalte; fehlende Parameter erhalten die Marke &H20000,
-    ' die beim Schreiben in den Antrieb übersprungen wird
+    ' die beim Schreiben in den Antrieb übersprungen wird, nur der Antriebstyp 297 bleibt wie er war
     Public Function ParameterFromDisk(ByVal FileName As String, ByVal Spalte As Integer) As Boolean
         Dim sr As System.IO.StreamReader = Nothing
         Dim TextIn, Name, Wert As String
         Dim n As Integer
         Dim rm As New Resources.ResourceManager(GetType(Dictionary))
         For n = 0 To 300
-            pL(n, Spalte) = &H20000
+            If n <> 297 Then pL(n, Spalte) = &H20000
         Next
         For n = 1 To 100
             VerVal(n) = ""
@@ -254,8 +254,10 @@ Partial Public Class Main
         OpenTextDialog.Filter = "SMART Dat File (*.dat)|*.dat"
         OpenTextDialog.InitialDirectory = myStandardPath
         If OpenTextDialog.ShowDialog = DialogResult.OK Then
-            If ParameterFromDisk(OpenTextDialog.FileName, 1) Then myFileName = OpenTextDialog.FileName
-            ParameterToForm(1)
+            If ParameterFromDisk(OpenTextDialog.FileName, 1) Then
+                myFileName = OpenTextDialog.FileName
+                ParameterToForm(1)
+            End If
         End If
     End Sub
 
@@ -283,6 +285,7 @@ Partial Public Class Main
 
     Private Sub mPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mPreview.Click
         FormToParameter(1)
+        PrintDocument1.PrintController = New Printing.PreviewPrintController()
         PrintPreviewDialog1.ShowDialog()
     End Sub
 #End Region
@@ -329,7 +332,7 @@ Partial Public Class Main
 
     Private Sub mRegister_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mRegister.Click
         Dim Eingabe As String = InputBox("Serial No.", mRegister.Text, Format(mySerialNo, "0"))
-        If IsNumeric(Eingabe) Then
+        If IsNumeric(Eingabe) AndAlso Math.Abs(Val(Eingabe)) < Long.MaxValue Then
             mySerialNo = Val(Eingabe)
             CreateIniFile()
             SecuritySettings()

@@ -14,6 +14,7 @@ Partial Public Class Main
                 ' Form values are taken into set 1 only after the user confirms; Cancel leaves
                 ' everything as it was.
                 FormToParameter(1)
+                PrintDocument1.PrintController = New Printing.StandardPrintController()
                 PrintDocument1.Print()
             End If
         Catch ex As Exception

@@ -221,6 +221,7 @@ ErrorSetP:
         For x As Integer = 0 To 300
             Main.pL(x, 1) = pL(x)
         Next
+        Main.PrintDocument1.PrintController = New Printing.PreviewPrintController()
         Main.PrintPreviewDialog1.ShowDialog()
     End Sub
 

@@ -45,6 +45,33 @@ Public Class DateiTests
         Assert.NotNull(Meldung)
     End Sub
 
+    ' Datei > Öffnen über den Dialog: eine falsche Datei wird gemeldet und lässt das Formular stehen,
+    ' eine Teildatei ohne Antriebstyp zeigt ihre Werte
+    <Fact>
+    Public Sub OeffnenEinerFalschenOderTeildateiBehaeltDasFormular()
+        Dim m As Main = Hauptfenster()
+        Dim smart As Smart = Feld(m, "fmSmart")
+        FormularMitErsatzparametern(m)
+        Dim Vorher As String = smart.fmBoostAUF.Text
+        IO.File.WriteAllText(Datei("brief"), "Sehr geehrte Damen und Herren," & vbLf & "anbei die Unterlagen." & vbLf)
+        IO.File.WriteAllText(Datei("teil"), " 0 :  155" & vbLf & " 96 :  77" & vbLf)
+        BeiFenster("MessageBoxForm", Sub(f) f.Close())
+        Oeffnen(m, Datei("brief"))
+        Assert.Equal(Vorher, smart.fmBoostAUF.Text)
+        Oeffnen(m, Datei("teil"))
+        Assert.Equal("77", smart.fmBoostAUF.Text)
+        Assert.Equal(Datei("teil"), Feld(m, "myFileName"))
+    End Sub
+
+    Private Sub Oeffnen(ByVal m As Main, ByVal Name As String)
+        BeiFenster("DialogForm", Sub(f)
+                                     f.Controls.OfType(Of ComboBox).First(Function(c) c.Text = "").Text = Name
+                                     f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                                     If f.Visible Then f.Close()
+                                 End Sub)
+        m.mOpenfromDisk.PerformClick()
+    End Sub
+
     ' Der Ausdruck zeigt die Werte: ändert sich ein Parameter, ändert sich das Bild der Seite
     <Fact>
     Public Sub AusdruckZeigtDieWerteDesFormulars()
@@ -60,6 +87,16 @@ Public Class DateiTests
             Assert.True(Vorher <> Nachher, "Parameter " & n & " fehlt im Ausdruck")
             m.pL(n, 1) = Werte(n)
         Next
+        ' Drucken nach der Seitenansicht gibt die Seite dem Drucker, nicht wieder der Vorschau
+        Dim Vorschau As New List(Of Boolean)
+        Dim Seitenzaehler As Drawing.Printing.PrintPageEventHandler = Sub(s, e) Vorschau.Add(m.PrintDocument1.PrintController.IsPreview)
+        AddHandler m.PrintDocument1.PrintPage, Seitenzaehler
+        BeiFenster("PrintPreviewDialog", Sub(f) f.Close())
+        m.mPreview.PerformClick()
+        BeiFenster("Print", Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick())
+        m.mPrint.PerformClick()
+        RemoveHandler m.PrintDocument1.PrintPage, Seitenzaehler
+        Assert.Equal({True, False}, Vorschau)
     End Sub
 
     Private Function Seite(ByVal m As Main) As String
