@@ -4,6 +4,9 @@ Partial Public Class Main
     Private myMaxautoWizzardVisible As Byte
     ' Parameter der Registerkarten außer System1 bis System4 (mSaveParameterSingle_Click), Format wie transferAll
     Private Const KundenParameter As String = "000;001;002;003;004;005;006;007;008;009;010;011;012;013;014;015;016;017;018;019;022;023;024;025;026;031;034;037;038;039;040;041;042;046;050;051;052;053;054;055;056;057;060;061;062;063;064;065;066;067;068;069;070;071;072;073;074;075;076;077;078;085;086;090;091;092;093;094;095;096;097;135;140;141;142;143;148;150;151;152;153;154;156;157;158;160;161;162;163;165;166;167;168;169;170;171;172;173;174;175;176;177;178;179;180;181;182;183;184;185;186;187;188;189;190;191;261;262;263;264;267;268;269;270;271;272;273;274;275;276;277;278;279;280;281;282;283;284;285;286;287;288;289;"
+    ' Schreiblisten der Registerkarten System1 und System3 (mSaveParameterSingle_Click)
+    Private Const System1Parameter As String = "138;139;133;134;163;277;289;136;011;296;097;098;099;047;298;"
+    Private Const System3Parameter As String = "079;080;081;082;083;084;155;112;113;"
 
 #Region "IrDA"
     '--------------------------------------------------------------------------------------------
@@ -291,12 +294,20 @@ Partial Public Class Main
 #End Region
 
 #Region "Events"
-    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ' Kundenparameter (alle Registerkarten außer System1 bis System4) und die Schreiblisten der
+    ' freigeschalteten System-Registerkarten (SecuritySettings) dürfen in 2.2 und 2.6 geschrieben werden
+    Private Sub ParameterFreigeben()
         Dim n As Integer
-        ' Kundenparameter (alle Registerkarten außer System1 bis System4) dürfen in 2.2 und 2.6 geschrieben werden
-        For n = 1 To Len(KundenParameter) Step 4
-            ap(Val(Mid(KundenParameter, n, 3))) = oldAc Or cuPar
+        Dim Liste As String = KundenParameter
+        If mySystemParameter1Visible = 1 Then Liste = Liste & System1Parameter
+        If mySystemParameter3Visible = 1 Then Liste = Liste & System3Parameter
+        For n = 1 To Len(Liste) Step 4
+            ap(Val(Mid(Liste, n, 3))) = oldAc Or cuPar
         Next
+    End Sub
+
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ParameterFreigeben()
         SetVer()
         fmSmart.MdiParent = Me
         fmStatus.MdiParent = Me
@@ -374,6 +385,8 @@ Partial Public Class Main
         fmWizzard.fmMyCom.Text = myCOM
         fmWizzard.myStandardPath.Text = myStandardPath
         fmWizzard.TabControl1.SelectedTab = fmWizzard.TabPage6
+        fmWizzard.NurSmartcode = True
+        fmWizzard.Button28.Visible = False
         fmWizzard.SetSmartcode.Enabled = (mySmartCodeGenerateVisible = 1)
         fmWizzard.ShowDialog()
     End Sub

@@ -468,6 +468,7 @@ Partial Public Class Main
         myCustomerWizzardTransferAllParameter = Mid(binCode, 17, 1)
         mySmartCodeGenerateVisible = Mid(binCode, 30, 1)
         myMaxautoWizzardVisible = Mid(binCode, 24, 1)
+        ParameterFreigeben()
 
         ' Only speeds 1 to 3 are kept; anything else becomes 2 and is saved.
         If myCommSpeed < 1 Or myCommSpeed > 3 Then myCommSpeed = 2 : CreateIniFile()

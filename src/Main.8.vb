@@ -140,13 +140,13 @@ Partial Public Class Main
             ParameterToActuator(1, "090;091;092;093;094;095;")
         End If
         If fmSmart.Panel.SelectedTab.Name = fmSmart.TabPageSystem1.Name Then
-            ParameterToActuator(1, "138;139;133;134;163;277;289;136;011;296;097;098;099;047;298;")
+            ParameterToActuator(1, System1Parameter)
         End If
         If fmSmart.Panel.SelectedTab.Name = fmSmart.TabPageSystem2.Name Then
             ParameterToActuator(1, "020;021;024;025;026;027;028;029;030;048;049;058;059;097;098;099;198;199;297;")
         End If
         If fmSmart.Panel.SelectedTab.Name = fmSmart.TabPageSystem3.Name Then
-            ParameterToActuator(1, "079;080;081;082;083;084;155;112;113;")
+            ParameterToActuator(1, System3Parameter)
         End If
         If fmSmart.Panel.SelectedTab.Name = fmSmart.TabPageMiscanellanous.Name Then
             ParameterToActuator(1, "019;022;023;085;135;")
@@ -371,6 +371,7 @@ Partial Public Class Main
         ' The wizard gets port and path through its own text boxes before it is shown modally.
         fmMaxauto.fmmyCom.Text = myCOM
         fmMaxauto.myStandardPath.Text = myStandardPath
+        fmMaxauto.SetSmartcode.Enabled = (mySmartCodeGenerateVisible = 1)
         fmMaxauto.ShowDialog()
     End Sub
 

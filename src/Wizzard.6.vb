@@ -155,11 +155,9 @@ ErrorTimer:
         ' and 345 give "0012 0345.dat".
         SaveTextDialog.FileName = Format(pL(21), "0000") & " " & Format(pL(20), "0000") & ".dat"
         If SaveTextDialog.ShowDialog = DialogResult.OK Then
-            ' If the dialog is cancelled, myFileName keeps its earlier value and the save
-            ' below still runs with it. An empty name writes nothing and shows no message.
             myFileName = SaveTextDialog.FileName
+            SaveParameterToDisk()
         End If
-        SaveParameterToDisk()
     End Sub
     Private Sub SaveParameterToDisk()
         Dim FileWriter As StreamWriter = Nothing

@@ -11,6 +11,15 @@ Partial Public Class Wizzard
     Private Const CmdBackup As Integer = 3
 
     ''' <summary>
+    ''' Von Extras > Smartcode geöffnet (Main.mSmartcode_Click): nur die Smartcode-Seite TabPage6.
+    ''' </summary>
+    Public NurSmartcode As Boolean
+
+    Private Sub TabControl1_Selecting(sender As Object, e As TabControlCancelEventArgs) Handles TabControl1.Selecting
+        If NurSmartcode AndAlso e.TabPage IsNot TabPage6 Then e.Cancel = True
+    End Sub
+
+    ''' <summary>
     ''' Zustandsanzeige wie bei den Set-Knöpfen: OK blau, sonst Error rot mit Beep.
     ''' </summary>
     Private Sub SetState(ByVal State As Label, ByVal ok As Boolean)
@@ -41,13 +50,13 @@ Partial Public Class Wizzard
 
     ''' <summary>
     ''' Smartcode Low in die 16 Kästchen: fmcb01 = 0x0001 (Zeichen 16) bis fmcb16 = 0x8000 (Zeichen 1).
-    ''' Gelesen wird der angezeigte Text, den Button27 setzt und SetSmartcode sendet.
+    ''' Gelesen wird Value, das auch eine eben getippte Eingabe schon übernommen hat.
     ''' </summary>
     Private Sub SmartcodeValuechange()
         Dim cb() As CheckBox = SmartcodeBoxes()
         SmartCodeUpdate = 1
         For n As Integer = 0 To 15
-            cb(n).Checked = (Mid(Main.ConvertDecimalToBinaryDouble(Val(fmSmartcodeLow.Text)), 16 - n, 1) = "1")
+            cb(n).Checked = (Mid(Main.ConvertDecimalToBinaryDouble(fmSmartcodeLow.Value), 16 - n, 1) = "1")
         Next
         SmartCodeUpdate = 0
     End Sub
@@ -153,8 +162,8 @@ Partial Public Class Wizzard
             CDbl(fmDrehmoKalibLinks.Text) * 100, CDbl(fmDrehmoKalibRechts.Text) * 100,
             Main.ConvFormToParam(fmOut20mAKorr2.Text * 100), Main.ConvFormToParam(fmSRG20mAKorr2.Text * 100), Main.ConvFormToParam(fmPID20mAKorr2.Text * 100),
             fmSprache.SelectedValue, fmInfozeile.Text, fmPotiSinn.Text, fmLCDKontrast.Text,
-            fmFabNrL.Text, fmFabNrH.Text, fmFabNrCode.SelectedValue, fmElFabNrL.Text, fmElFabNrH.Text, fmElFabNrCode.SelectedValue,
-            fmElCodeL.Text, fmElCodeH.Text, fmElSerie1.Text, fmElSerie2.Text, fmElSerie3.Text, fmElSerie4.Text,
+            Val(fmFabNrL.Text), Val(fmFabNrH.Text), fmFabNrCode.SelectedValue, Val(fmElFabNrL.Text), Val(fmElFabNrH.Text), fmElFabNrCode.SelectedValue,
+            Val(fmElCodeL.Text), Val(fmElCodeH.Text), Val(fmElSerie1.Text), Val(fmElSerie2.Text), Val(fmElSerie3.Text), Val(fmElSerie4.Text),
             fmHWConfig.Value, fmBasisConf.Value, fmLCDGain.Text, fmGMRType.Text, fmFUnr.Text, fmAntriebsnr.Text,
             fmProjekt.SelectedValue, fmProjektSub.SelectedValue,
             Main.ConvKKSFormToParam(Mid(fmKKS.Text, 1, 3)), Main.ConvKKSFormToParam(Mid(fmKKS.Text, 4, 3)), Main.ConvKKSFormToParam(Mid(fmKKS.Text, 7, 3)),

@@ -72,6 +72,26 @@ Public Class TransferTests
         Assert.Contains("parameter 5 = " & Formular()(5), Protokoll())
     End Sub
 
+    ' Eine System-Registerkarte wird nur geschrieben, wenn SecuritySettings sie freigeschaltet hat
+    <Fact>
+    Public Sub SystemseiteWirdNurFreigeschaltetGeschrieben()
+        Dim Gesperrt() As Byte = CType(Feld(m, "ap"), Byte()).Clone()
+        smart.Panel.SelectedTab = smart.TabPageSystem1
+        m.mLoadParameterSingle.PerformClick()
+        smart.fmLCDKontrast.Value = smart.fmLCDKontrast.Value + 1
+        m.mSaveParameterSingle.PerformClick()
+        Assert.DoesNotContain("parameter 296 =", Protokoll())
+        Try
+            FeldSetzen(m, "mySystemParameter1Visible", CByte(1))
+            Aufruf(m, "ParameterFreigeben")
+            m.mSaveParameterSingle.PerformClick()
+        Finally
+            FeldSetzen(m, "mySystemParameter1Visible", CByte(0))
+            FeldSetzen(m, "ap", Gesperrt)
+        End Try
+        Assert.Contains("parameter 296 = " & Formular()(296), Protokoll())
+    End Sub
+
     <Fact>
     Public Sub OhneWahlschalterAufFernWartetDasLesen()
         Ersatzantrieb.Starten("--switch", "2")

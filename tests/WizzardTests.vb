@@ -154,6 +154,36 @@ Public Class WizzardTests
         End Try
     End Sub
 
+    ' Extras > Smartcode bietet nur die Smartcode-Seite: keine andere Seite, kein Speichern, nichts wird
+    ' geschrieben; der Abgleich-Assistent gibt "Smartcode setzen" nur mit dem Lizenzbit frei
+    <Fact>
+    Public Sub SmartcodeMenueOeffnetNurDieSmartcodeSeite()
+        Dim m As Main = Hauptfenster()
+        Dim Seiten As New List(Of String)
+        Dim Speichern As Boolean = True
+        Dim Setzen As Boolean = True
+        Ersatzantrieb.Starten()
+        BeiFenster("Wizzard", Sub(f)
+                                  Dim w As Wizzard = f
+                                  For Each Seite As TabPage In w.TabControl1.TabPages
+                                      w.TabControl1.SelectedTab = Seite
+                                      Seiten.Add(w.TabControl1.SelectedTab.Name)
+                                  Next
+                                  Speichern = w.Button28.Visible
+                                  w.Close()
+                              End Sub)
+        m.mSmartcode.PerformClick()
+        Assert.Equal({"TabPage6"}, Seiten.Distinct())
+        Assert.False(Speichern)
+        Assert.DoesNotContain("parameter", Ersatzantrieb.Protokoll())
+        BeiFenster("Wizzard", Sub(f)
+                                  Setzen = CType(f, Wizzard).SetSmartcode.Enabled
+                                  f.Close()
+                              End Sub)
+        m.mMaxauto.PerformClick()
+        Assert.False(Setzen)
+    End Sub
+
     ' Der Parameterauszug liest die Parameter des Antriebs und speichert sie mit der Firmware über den Dialog als .dat
     <Fact>
     Public Sub ParameterauszugSchreibtEineDatDatei()
