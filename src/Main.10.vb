@@ -307,7 +307,6 @@ Partial Public Class Main
     End Sub
 
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ParameterFreigeben()
         SetVer()
         fmSmart.MdiParent = Me
         fmStatus.MdiParent = Me
