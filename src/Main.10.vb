@@ -23,7 +23,7 @@ Partial Public Class Main
     Public Function IRDAGetFullID(ByRef ShortId As Integer, ByRef LongId As Integer) As Integer
         Dim FullId As UInteger
         IRDAGetFullID = comm.FullIdRead(ShortId, FullId)
-        LongId = FullId
+        LongId = BitConverter.ToInt32(BitConverter.GetBytes(FullId), 0)
     End Function
 
     Public Function IRDASetID(ByVal Id As Integer) As Integer

@@ -227,8 +227,7 @@ Partial Public Class Main
     End Function
 
     ' Pr&auml;dikat gibt den Faktor von Stellbereich in D-Byte auf Rampe in % zur&uuml;ck
-    Function A_Faktor_Rampe(ByVal Antriebsnummer As Integer) As Integer
-        ' The function returns Integer, so 27.2 for drives 6 and 7 comes back as 27.
+    Function A_Faktor_Rampe(ByVal Antriebsnummer As Integer) As Double
         A_Faktor_Rampe = Choose(Antriebsnummer + 1, 10, 10, 10, 10, 10, 10, 27.2, 27.2)
     End Function
 

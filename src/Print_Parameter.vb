@@ -30,8 +30,10 @@ Public Class Print_Parameter
         StringFormat.FormatFlags = StringFormatFlags.DirectionVertical
 
         e.Graphics.DrawString(_text, _font, _brush, x, y, StringFormat)
-        ''Dispose Graphics Object
-        graphicsObj.Dispose()
+        'Dispose own drawing objects; the Graphics object belongs to the print controller
+        _font.Dispose()
+        _brush.Dispose()
+        StringFormat.Dispose()
 
     End Sub
 

@@ -26,7 +26,7 @@ Class serialClass
     Private iId As Integer
     ''' <summary>
     ''' These values are applied on every open, including the reopen inside SingleProtocol after a
-    ''' read failure.
+    ''' read failure, which afterwards puts the previous read timeout back.
     ''' </summary>
     Public newReadTimeout As Integer = 100
     Public newWriteTimeout As Integer = 100
@@ -48,7 +48,9 @@ Class serialClass
                 End If
             End While
         Else
+            refreshing = True
             fret = OpenPortIrda(port)
+            refreshing = False
         End If
 
         Return fret
@@ -84,13 +86,13 @@ Class serialClass
         ComPort.DtrEnable = False
         ' With DTR dropped, CTS must be up or the dongle counts as absent. On NoDongle the port is
         ' left open; the next open closes it first.
-        If ComPort.CtsHolding = 0 Or ComPort.DsrHolding = 1 Then Return errorCodes.NoDongle
+        If ComPort.CtsHolding = False Or ComPort.DsrHolding = True Then Return errorCodes.NoDongle
 
         Thread.Sleep(CUInt(10))
         ComPort.DtrEnable = True
         Thread.Sleep(CUInt(10))
         ComPort.RtsEnable = False
-        If ComPort.CtsHolding = 1 Or ComPort.DsrHolding = 0 Then Return errorCodes.NoDongle
+        If ComPort.CtsHolding = True Or ComPort.DsrHolding = False Then Return errorCodes.NoDongle
 
         Thread.Sleep(CUInt(10))
         ' This NUL byte goes out at 9600, before the switch to 115200.
@@ -155,7 +157,7 @@ Class serialClass
     End Function
     ''' <summary>
     ''' Only ReadTotal and WriteTotal are applied, and only to an open port; OK is returned either
-    ''' way. Any later open resets both timeouts to newReadTimeout and newWriteTimeout.
+    ''' way. Any later OpenPort resets both timeouts to newReadTimeout and newWriteTimeout.
     ''' </summary>
     Public Function SetTimeouts(ByVal ReadInterval As Integer, ByVal ReadNull As Integer, ByVal ReadTotal As Integer, ByVal WriteNull As Integer, ByVal WriteTotal As Integer) As errorCodes
         If ComPort.IsOpen Then
@@ -211,10 +213,10 @@ Class serialClass
                     i2 = i2 + 1
                 End While
 
-                tryCount = 0
-                While tryCount < 8 'Echo
-                    RecData(tryCount) = SendData(tryCount)
-                    tryCount = tryCount + 1
+                i = 0
+                While i < 8 'Echo
+                    RecData(i) = SendData(i)
+                    i = i + 1
                 End While
 
                 Try 'Read again
@@ -232,18 +234,18 @@ Class serialClass
                     ' iecho is 1, so this flag must be right before any later exchange. On a read
                     ' timeout the catch below sets it to 0.
                     iecho = 1 'If smart is returning echo
-                    tryCount = 0
-                    While tryCount < 8
-                        RecDataBuffer(tryCount) = SendData(tryCount)
-                        tryCount = tryCount + 1
+                    i = 0
+                    While i < 8
+                        RecDataBuffer(i) = SendData(i)
+                        i = i + 1
                     End While
 
                 Catch ex As Exception
                     iecho = 0
-                    tryCount = 0
-                    While tryCount < 8 'Copy Echo to readdata if no second read aswer
-                        RecDataBuffer(tryCount) = RecData(tryCount)
-                        tryCount = tryCount + 1
+                    i = 0
+                    While i < 8 'Copy Echo to readdata if no second read aswer
+                        RecDataBuffer(i) = RecData(i)
+                        i = i + 1
                     End While
                 End Try
 
@@ -271,7 +273,7 @@ Class serialClass
             tryCount = tryCount + 1
         End While
 
-        Return errorCodes.OK
+        Return ferr
 
     End Function
     Private Function TestConnectionBT() As errorCodes
@@ -339,7 +341,7 @@ Class serialClass
             tryCount = tryCount + 1
         End While
 
-        Return errorCodes.OK
+        Return ferr
 
     End Function
 
@@ -372,14 +374,14 @@ Class serialClass
         Return errorCodes.OK
 
     End Function
-    Public Function ParameterVerify(ByVal parameterNo As Integer, ByVal parameterValue As Integer) As errorCodes
+    Public Function ParameterVerify(ByVal parameterNo As Integer, ByRef parameterValue As Integer) As errorCodes
 
         Dim frame As protocol
         Dim ferr As errorCodes
         frame.command = 2
         frame.id = iId
         frame.number = parameterNo
-        frame.value = 0
+        frame.value = parameterValue
 
         ferr = FullProtocol(frame)
         If ferr = errorCodes.OK Then
@@ -487,7 +489,7 @@ Class serialClass
             shortId = frame.readId
             ' The upper 16 bits come from readNumber and the lower from readValue; for example,
             ' readNumber 1 and readValue 2 give 65538.
-            fullId = (frame.readNumber << 16) + frame.readValue
+            fullId = (CUInt(frame.readNumber) << 16) + frame.readValue
         Else
             Return ferr
         End If
@@ -621,14 +623,17 @@ Class serialClass
 
     End Function
 
-    ' Reopens the port after a failed read. A failed read inside the reopen's own TestConnection
-    ' does not reopen again, so a port that stays silent ends in Err instead of an endless chain
-    ' of reopens.
+    ' Reopens the port after a failed read. A failed read inside an open's TestConnection (OpenPort
+    ' or this reopen) does not reopen again, so a port that stays silent ends in Err instead of an
+    ' endless chain of reopens. The read timeout in force before the reopen (CommandSetSlow's 2000 ms) is put
+    ' back for the remaining tries.
     Private refreshing As Boolean = False
     Private Sub PortRefresh()
         If refreshing Then Return
         refreshing = True
+        Dim readTimeout As Integer = ComPort.ReadTimeout
         OpenPortIrda(ComPort.PortName)
+        ComPort.ReadTimeout = readTimeout
         refreshing = False
     End Sub
 

@@ -390,7 +390,7 @@ Err1:
                     Else
                         GoTo Err2
                     End If
-                    fmSmartcode.Text = Hex(SC) + Hex(SCL) + Hex(SCR)
+                    fmSmartcode.Text = Hex(SC) + " " + Hex(SCL) + " " + Hex(SCR)
                 End If
 
                 'Setzen der Werte die durch den Kalibrierungszyklus verändert wurden falls autocall kein Häkchen hat

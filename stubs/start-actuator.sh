@@ -1,7 +1,7 @@
 #!/bin/bash
 # Stand-in for the actuator with its IrDA/Bluetooth link: builds what is missing, links a pty pair
 # with socat (end A = the program's COM port, end B = the stand-in) and runs Actuator/ on end B.
-#   stubs/start-actuator.sh [--bt] [--switch N] [--params FILE]   foreground, Ctrl-C stops all
+#   stubs/start-actuator.sh [--bt] [--switch N] [--params FILE] [--id FULLID]   foreground, Ctrl-C stops all
 #   stubs/start-actuator.sh --background [options]                 returns when ready (pids in DIR/pids)
 #   stubs/start-actuator.sh --stop                                 stops a background start
 # DIR = $ACTUATOR_DIR or /tmp/smarttool-actuator. The program then needs

@@ -22,6 +22,9 @@ Public Class SerialTests
             Assert.Equal(serialClass.errorCodes.OK, s.ParameterWrite(96, 40000))
             Assert.Equal(serialClass.errorCodes.OK, s.ParameterRead(96, Wert))
             Assert.Equal(40000, Wert)
+            Wert = 0
+            Assert.Equal(serialClass.errorCodes.OK, s.ParameterVerify(96, Wert))
+            Assert.Equal(40000, Wert)
             Assert.Equal(serialClass.errorCodes.OK, s.HistoryRead(5, Wert, Zeit))
             Assert.Equal(38, Wert)
             Assert.Equal(300, Zeit)
@@ -31,7 +34,7 @@ Public Class SerialTests
         End Try
     End Sub
 
-    ' Der Test spielt das Gerät: erst Antworten mit falscher Prüfsumme, dann keine mehr; zuletzt fehlt der Port
+    ' Der Test spielt das Gerät: erst Antworten mit falscher Prüfsumme, dann nur das Echo, dann keine mehr; zuletzt fehlt der Port
     <Fact>
     Public Sub FalschePruefsummeStummerUndFehlenderPortGebenIhreFehler()
         Hauptfenster()
@@ -41,7 +44,7 @@ Public Class SerialTests
         Dim Paar As Process = Process.Start(New ProcessStartInfo("socat", "pty,link=" & X & ",raw,echo=0 pty,link=" & Y & ",raw,echo=0") With {.UseShellExecute = False})
         Dim Geraet As New IO.Ports.SerialPort(Y, 115200)
         Dim s As New serialClass
-        Dim Antworten As Boolean = True
+        Dim Antworten As Boolean = True, Echo As Boolean = False
         Dim Wert As Integer
         Try
             For i As Integer = 1 To 50
@@ -59,7 +62,12 @@ Public Class SerialTests
                                                             Continue While
                                                         End If
                                                         Dim Daten(n - 1) As Byte
-                                                        Puffer.AddRange(Daten.Take(Geraet.Read(Daten, 0, n)))
+                                                        n = Geraet.Read(Daten, 0, n)
+                                                        If Echo Then
+                                                            Geraet.Write(Daten, 0, n)
+                                                            Continue While
+                                                        End If
+                                                        Puffer.AddRange(Daten.Take(n))
                                                         While Puffer.Count >= 8
                                                             Dim Rahmen() As Byte = Puffer.Take(8).ToArray()
                                                             If (Rahmen.Take(7).Sum(Function(b) CInt(b)) And 255) = Rahmen(7) Then
@@ -75,8 +83,12 @@ Public Class SerialTests
                                                 End Sub)
             Spieler.IsBackground = True
             Spieler.Start()
-            Assert.Equal(serialClass.errorCodes.OK, s.OpenPort(X))
+            Assert.Equal(serialClass.errorCodes.ChecksumError, s.OpenPort(X))
             Assert.Equal(serialClass.errorCodes.ChecksumError, s.ParameterRead(20, Wert))
+            Echo = True ' Bluetooth: das Echo ist keine Antwort auf die Verbindungsprüfung
+            s.BTActive = True
+            Assert.Equal(serialClass.errorCodes.Err, s.OpenPort(X))
+            s.BTActive = False
             Antworten = False
             Spieler.Join()
             ' Stummer Port: die Wiederöffnung in SingleProtocol endet, spätestens nach 10 s
@@ -98,18 +110,19 @@ Public Class SerialTests
         End Try
     End Sub
 
-    ' Info > Update: Fabriknummer und Firmware des Ersatzantriebs; ohne Antrieb das Fehlerfenster, Port zu
+    ' Info > Update: Fabriknummer und Firmware eines Antriebs mit oberstem Bit in der vollen Id; ohne Antrieb das Fehlerfenster, Port zu
     <Fact>
     Public Sub InfoUpdateZeigtDenAntriebOderMeldetDassErNichtAntwortet()
         Dim m As Main = Hauptfenster()
         Dim fmInfo As Info = Feld(m, "fmInfo")
         Dim Werte() As Integer = Ersatzparameter()
-        fmInfo.fmUpdate.PerformClick()
-        Assert.Contains(Format(Werte(21), "00000") & " " & Format(Werte(20), "00000"), fmInfo.InfoText.Text)
-        Assert.Contains("Firmware: 1.450", fmInfo.InfoText.Text)
-        Assert.False(Feld(Feld(m, "comm"), "ComPort").IsOpen)
-        Assert.Empty(Application.OpenForms.OfType(Of ErrorBox)())
         Try
+            Ersatzantrieb.Starten("--id 4294901761")
+            fmInfo.fmUpdate.PerformClick()
+            Assert.Contains(Format(Werte(21), "00000") & " " & Format(Werte(20), "00000"), fmInfo.InfoText.Text)
+            Assert.Contains("Firmware: 1.450", fmInfo.InfoText.Text)
+            Assert.False(Feld(Feld(m, "comm"), "ComPort").IsOpen)
+            Assert.Empty(Application.OpenForms.OfType(Of ErrorBox)())
             Ersatzantrieb.Stoppen()
             fmInfo.fmUpdate.PerformClick()
             Dim Fehler() As ErrorBox = Application.OpenForms.OfType(Of ErrorBox)().ToArray()

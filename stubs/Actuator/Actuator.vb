@@ -2,7 +2,7 @@
 ' the IrDA frames (8 bytes: cmd, id, number, value, additive checksum) or, with --bt, the
 ' Bluetooth frames (11 bytes: 2, 128, cmd, id, number, value, CRC-16) on a serial port, normally
 ' end B of a socat pty pair (see ../start-actuator.sh; needs LD_PRELOAD=../modemlines .so).
-' Aufruf: mono Actuator.exe PORT [--bt] [--switch N] [--params FILE]
+' Aufruf: mono Actuator.exe PORT [--bt] [--switch N] [--params FILE] [--id FULLID]
 Module Program
 
     Private Port As New SerialPort
@@ -13,7 +13,7 @@ Module Program
     Private Hist20 As Integer = 0
 
     Private Const ShortId As Integer = 17
-    Private Const LongId As Integer = 1234567
+    Private LongId As Long = 1234567
     Private Const Firmware As Integer = 1450
 
     Function Main(ByVal args() As String) As Integer
@@ -31,13 +31,16 @@ Module Program
                 Case "--params"
                     i = i + 1
                     paramFile = args(i)
+                Case "--id"
+                    i = i + 1
+                    LongId = CLng(args(i))
                 Case Else
                     portName = args(i)
             End Select
             i = i + 1
         End While
         If portName = "" Then
-            Console.Error.WriteLine("usage: Actuator.exe PORT [--bt] [--switch N] [--params FILE]")
+            Console.Error.WriteLine("usage: Actuator.exe PORT [--bt] [--switch N] [--params FILE] [--id FULLID]")
             Return 2
         End If
 
@@ -132,7 +135,7 @@ Module Program
                     Console.WriteLine("parameter " & number & " = " & pL(number))
                 End If
             Case 5 'volle Id
-                rNumber = LongId >> 16
+                rNumber = (LongId >> 16) And &HFFFF
                 rValue = LongId And &HFFFF
             Case 6 'Istwerte
                 rValue = CurrentValue(number)
