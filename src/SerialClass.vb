@@ -625,8 +625,8 @@ Class serialClass
 
     ' Reopens the port after a failed read. A failed read inside an open's TestConnection (OpenPort
     ' or this reopen) does not reopen again, so a port that stays silent ends in Err instead of an
-    ' endless chain of reopens. The read timeout in force before the reopen (CommandSetSlow's 2000 ms) is put
-    ' back for the remaining tries.
+    ' endless chain of reopens. The read timeout in force before the reopen (CommandSetSlow's
+    ' 2000 ms) is put back for the remaining tries.
     Private refreshing As Boolean = False
     Private Sub PortRefresh()
         If refreshing Then Return
