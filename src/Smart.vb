@@ -51,7 +51,7 @@ Public Class Smart
         Fuellen(fmPosMode, Texte(RM, "Aus", "lbPoti", "lbESM"))
         Fuellen(fmLUXOperation, Texte(RM, "LUXOperation100", "LUXOperation75", "LUXOperation50", "LUXOperation25", "LUXOperation0"))
         Fuellen(fmLUXIdle, Texte(RM, "LUXIdle100", "LUXIdle75", "LUXIdle50", "LUXIdle25", "LUXIdle0"))
-        ' Code 2 of the torque characteristic is printed with the text Takten4 (Main.7).
+        ' Code 2 of the torque characteristic is printed with the text Takten4 (Main.PrintPage).
         For Each cmb In New ComboBox() {fmDrehmoKennAuf, fmDrehmoKennZu}
             Fuellen(cmb, Texte(RM, "Takten0", "Takten1", "Takten4"))
         Next
@@ -120,7 +120,7 @@ Public Class Smart
 
     '**************************************************************************************
     ' ActuatorTypeChange: limits, step, decimal places and unit of the scaled fields for the
-    ' actuator type (tables in Main.8). Values already in a field are clamped to the new limits;
+    ' actuator type (tables in Main.Menus). Values already in a field are clamped to the new limits;
     ' ParameterToForm widens the limits again for values outside them.
     Public Sub ActuatorTypeChange(ByVal Antriebsnummer As Integer)
         Dim n As Integer = Antriebsnummer
@@ -165,7 +165,7 @@ Public Class Smart
     Public Sub verChange()
     End Sub
 
-    ' Sets a NumericUpDown, widening its limits first as SetParameterToForm (Main.9) does.
+    ' Sets a NumericUpDown, widening its limits first as SetParameterToForm (Main.Versions) does.
     Private Sub Setzen(ByVal Feld As NumericUpDown, ByVal Wert As Decimal)
         If Feld.Maximum < Wert Then Feld.Maximum = Wert
         If Feld.Minimum > Wert Then Feld.Minimum = Wert
@@ -200,7 +200,7 @@ Public Class Smart
 
     '**************************************************************************************
     ' Random electronic serial and code, with the ranges Main uses for a new serial code
-    ' (Main.6): &HFF01 to &HFFFE for the first word, 1 to 65534 for the others.
+    ' (Main.TransferTimer): &HFF01 to &HFFFE for the first word, 1 to 65534 for the others.
     Private Sub lbElSerieRandom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lbElSerieRandom.Click
         Randomize()
         fmElSerie1.Text = &HFF00 + Int(&HFE * Rnd()) + 1

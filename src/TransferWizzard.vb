@@ -134,7 +134,7 @@ Partial Public Class TransferWizzard
         bCW22Abort.Enabled = False
     End Sub
 
-    ' Schreiben starten (wie Main.6.vb im Listenmodus)
+    ' Schreiben starten (wie Main.TransferTimer.vb im Listenmodus)
     Private Sub bCW22Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW22Save.Click
         bCW22Abort.Visible = True
         bCW22Abort.Enabled = True

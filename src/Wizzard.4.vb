@@ -1,4 +1,0 @@
-Partial Public Class Wizzard
-    Inherits System.Windows.Forms.Form
-
-End Class
