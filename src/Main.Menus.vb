@@ -5,7 +5,7 @@ Imports System.IO.Ports
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Private Sub MenuItem5_Click(sender As Object, e As EventArgs) Handles mPrint.Click
+    Private Sub mPrint_Click(sender As Object, e As EventArgs) Handles mPrint.Click
         Try
             Dim PrintDialog1 As New PrintDialog()
             PrintDialog1.Document = PrintDocument1
@@ -374,7 +374,7 @@ Partial Public Class Main
         fmMaxauto.ShowDialog()
     End Sub
 
-    Private Sub mCheckCom_Click(sender As Object, e As EventArgs) Handles mOptions.Click
+    Private Sub mOptions_Click(sender As Object, e As EventArgs) Handles mOptions.Click
         Dim fmSetPara As New SetPara()
 
         ' Port and path go to the default SetPara instance, the same one shown below.

@@ -41,22 +41,19 @@ Partial Public Class Wizzard
     Private Sub fmBasisConfcb08_CheckedChanged(sender As Object, e As EventArgs) Handles fmBasisConfcb08.CheckedChanged
         If SmartCodeUpdate = 0 Then BasisConfCBchange()
     End Sub
-    Private Sub fmBasisConfcb11_CheckedChanged(sender As Object, e As EventArgs) Handles fmBasisConfcb12.CheckedChanged
+    Private Sub fmBasisConfcb12_CheckedChanged(sender As Object, e As EventArgs) Handles fmBasisConfcb12.CheckedChanged
         If SmartCodeUpdate = 0 Then BasisConfCBchange()
     End Sub
-    Private Sub fmBasisConfcb12_CheckedChanged(sender As Object, e As EventArgs) Handles fmBasisConfcb13.CheckedChanged
+    Private Sub fmBasisConfcb13_CheckedChanged(sender As Object, e As EventArgs) Handles fmBasisConfcb13.CheckedChanged
         If SmartCodeUpdate = 0 Then BasisConfCBchange()
     End Sub
-    Private Sub fmBasisConfcb13_CheckedChanged(sender As Object, e As EventArgs) Handles fmBasisConfcb14.CheckedChanged
+    Private Sub fmBasisConfcb14_CheckedChanged(sender As Object, e As EventArgs) Handles fmBasisConfcb14.CheckedChanged
         If SmartCodeUpdate = 0 Then BasisConfCBchange()
     End Sub
-    Private Sub fmBasisConfcb14_CheckedChanged(sender As Object, e As EventArgs) Handles fmBasisConfcb15.CheckedChanged
+    Private Sub fmBasisConfcb15_CheckedChanged(sender As Object, e As EventArgs) Handles fmBasisConfcb15.CheckedChanged
         If SmartCodeUpdate = 0 Then BasisConfCBchange()
     End Sub
-    Private Sub fmBasisConfcb15_CheckedChanged(sender As Object, e As EventArgs) Handles fmBasisConfcb16.CheckedChanged
-        If SmartCodeUpdate = 0 Then BasisConfCBchange()
-    End Sub
-    Private Sub fmBasisConfcb16_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub fmBasisConfcb16_CheckedChanged(sender As Object, e As EventArgs) Handles fmBasisConfcb16.CheckedChanged
         If SmartCodeUpdate = 0 Then BasisConfCBchange()
     End Sub
     Private Sub SetConfigCode_Click(sender As Object, e As EventArgs) Handles SetConfigCode.Click

@@ -189,10 +189,9 @@ Partial Public Class Wizzard
     End Sub
 
     ''' <summary>
-    ''' Despite the name, this handles SelectedIndexChanged, so it runs on every tab switch,
-    ''' including those made by the wizard buttons.
+    ''' Runs on every tab switch, including those made by the wizard buttons.
     ''' </summary>
-    Private Sub TabControl1_Enter(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         ' Any tab switch disables WizzardTimer1, which also stops a calibration run started by
         ' AutoSollCal. Nothing restarts it on return.
         WizzardTimer1.Enabled = False
