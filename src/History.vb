@@ -39,19 +39,19 @@ Public Class History
     End Sub
 
     Public Sub Beschriftung()
-        Dim Resources As New Resources.ResourceManager(GetType(Dictionary))
-        Me.Text = Resources.GetString("lbHistory")
-        fmUpdate.Text = Resources.GetString("lbUpdate")
+        Dim rm As New Resources.ResourceManager(GetType(Dictionary))
+        Me.Text = rm.GetString("lbHistory")
+        fmUpdate.Text = rm.GetString("lbUpdate")
     End Sub
 
     Public Sub HistoryUpdate()
-        Dim Resources As New Resources.ResourceManager(GetType(Dictionary))
+        Dim rm As New Resources.ResourceManager(GetType(Dictionary))
         Dim i, Wert, Zeit As Integer
         HistoryText.Text = ""
         If Main.ComPortOpen(fmComPort.Text, ShortId, LongId) = IRDAOK Then
             For i = 0 To IIf(HistoryFull, 99, 9)
                 If Main.IRDAReadHistory(i, Wert, Zeit) <> IRDAOK Then Exit For
-                HistoryText.AppendText(Format(i + 1, "00") & ": " & Resources.GetString("lbHistoryValue") & " " & Wert & ", " & Resources.GetString("lbHistoryTime") & " " & Zeit & vbCrLf)
+                HistoryText.AppendText(Format(i + 1, "00") & ": " & rm.GetString("lbHistoryValue") & " " & Wert & ", " & rm.GetString("lbHistoryTime") & " " & Zeit & vbCrLf)
             Next
         End If
         If i = 0 Then

@@ -14,9 +14,9 @@ Public Class Info
     ''' language.
     ''' </summary>
     Public Sub Beschriftung()
-        Dim Resources As New Resources.ResourceManager(GetType(Dictionary))
-        Me.Text = Resources.GetString("lbInfo")
-        fmUpdate.Text = Resources.GetString("lbUpdate")
+        Dim rm As New Resources.ResourceManager(GetType(Dictionary))
+        Me.Text = rm.GetString("lbInfo")
+        fmUpdate.Text = rm.GetString("lbUpdate")
     End Sub
 
     Private Sub Info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -38,7 +38,7 @@ Public Class Info
         Dim SmartcodeLow As Integer
         Dim SmartcodeMid As Integer
         Dim SmartcodeHigh As Integer
-        Dim Resources As New Resources.ResourceManager(GetType(Dictionary))
+        Dim rm As New Resources.ResourceManager(GetType(Dictionary))
         ' The port name comes from the hidden fmComPort box, so its text has to be set before
         ' Infoupdate is called.
         If (Main.ComPortOpen(fmComPort.Text, ShortId, LongId) = IRDAOK) Then
@@ -48,13 +48,13 @@ Public Class Info
                     ' failure before this point leaves the old text in place, and a later failure
                     ' leaves a partial listing. Format pads to five digits, so 42 shows as 00042.
                     ' Parameter 21 is shown before parameter 20.
-                    InfoText.Text = Resources.GetString("lbFabNr") & ": " & Format(ElProductionnumber, "00000")
+                    InfoText.Text = rm.GetString("lbFabNr") & ": " & Format(ElProductionnumber, "00000")
                     InfoText.Text = InfoText.Text & " " & Format(Productionnumber, "00000")
 
 
                     If (Main.IRDAReadParameter(27, Productionnumber) = IRDAOK) Then
                         If (Main.IRDAReadParameter(28, ElProductionnumber) = IRDAOK) Then
-                            InfoText.Text = InfoText.Text() & vbCrLf & Resources.GetString("lbElFabNr") & ": " & Format(ElProductionnumber, "00000")
+                            InfoText.Text = InfoText.Text() & vbCrLf & rm.GetString("lbElFabNr") & ": " & Format(ElProductionnumber, "00000")
                             InfoText.Text = InfoText.Text & " " & Format(Productionnumber, "00000")
 
                             If (Main.IRDAReadParameter(48, ElSerialnumber0) = IRDAOK) Then
@@ -64,7 +64,7 @@ Public Class Info
                                             ' The serial line is left out if any of the four parts
                                             ' reads 0, but the update goes on.
                                             If Not ((ElSerialnumber0 = 0) Or (ElSerialnumber1 = 0) Or (ElSerialnumber2 = 0) Or (ElSerialnumber3 = 0)) Then
-                                                InfoText.Text = InfoText.text() & vbCrLf & Resources.GetString("lbElSerie") & ": " & Hex(ElSerialnumber0) & "-" & Hex(ElSerialnumber1) & "-" & Hex(ElSerialnumber2) & "-" & Hex(ElSerialnumber3)
+                                                InfoText.Text = InfoText.text() & vbCrLf & rm.GetString("lbElSerie") & ": " & Hex(ElSerialnumber0) & "-" & Hex(ElSerialnumber1) & "-" & Hex(ElSerialnumber2) & "-" & Hex(ElSerialnumber3)
                                             End If
 
 
@@ -119,59 +119,59 @@ Public Class Info
                                                     End If
                                                 End If
 
-                                                InfoText.Text = InfoText.text() & vbCrLf & Resources.GetString("SmartcodeFeatures") & ":"
+                                                InfoText.Text = InfoText.text() & vbCrLf & rm.GetString("SmartcodeFeatures") & ":"
                                                 ' Character 16 is tested for Smartcode0x0001 and
                                                 ' character 1 for Smartcode0x8000. So the converted
                                                 ' string has to be 16 digits, most significant bit
                                                 ' first. A shorter or longer string would shift
                                                 ' every feature.
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 16, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0001")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0001")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 15, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0002")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0002")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 14, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0004")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0004")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 13, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0008")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0008")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 12, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0010")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0010")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 11, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0020")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0020")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 10, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0040")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0040")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 9, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0080")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0080")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 8, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0100")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0100")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 7, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0200")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0200")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 6, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0400")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0400")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 5, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x0800")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x0800")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 4, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x1000")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x1000")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 3, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x2000")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x2000")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 2, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x4000")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x4000")
                                                 End If
                                                 If (Mid((Main.ConvertDecimalToBinaryDouble(Productionnumber)), 1, 1) = 1) Then
-                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & Resources.GetString("Smartcode0x8000")
+                                                    InfoText.Text = InfoText.Text & vbCrLf & "   " & rm.GetString("Smartcode0x8000")
                                                 End If
 
                                                 ' This is the only path that skips the error window,

@@ -171,17 +171,17 @@ Partial Public Class Main
     End Sub
 
     Private Sub TransferWizzardRun(ByVal Status As String, ByVal Spalte As Integer, ByVal Liste As String)
-        fmTranferWizzard.fmSpalte.Text = Spalte
-        fmTranferWizzard.fmMyCom.Text = myCOM
-        fmTranferWizzard.transferAll.Text = Liste
-        fmTranferWizzard.fmIrdaError.Text = ""
-        fmTranferWizzard.fmTimerStatus.Text = Status
+        fmTransferWizzard.fmSpalte.Text = Spalte
+        fmTransferWizzard.fmMyCom.Text = myCOM
+        fmTransferWizzard.transferAll.Text = Liste
+        fmTransferWizzard.fmIrdaError.Text = ""
+        fmTransferWizzard.fmTimerStatus.Text = Status
         MainTimer1.Interval = 150
         MainTimer1.Enabled = True
-        fmTranferWizzard.ShowDialog()
+        fmTransferWizzard.ShowDialog()
         MainTimer1.Enabled = False
         IRDAComPortClose()
-        fmTranferWizzard.fmTimerStatus.Text = ""
+        fmTransferWizzard.fmTimerStatus.Text = ""
     End Sub
 #End Region
 

@@ -19,42 +19,42 @@ Partial Public Class Main
         Dim key As Integer
         ' key selects the pL column. fmSpalte.Text must convert to Integer, or this assignment
         ' throws InvalidCastException.
-        key = fmTranferWizzard.fmSpalte.Text
+        key = fmTransferWizzard.fmSpalte.Text
         ' The stages are separate Ifs, not ElseIf. A stage that sets the next status lets that
         ' stage run in the same tick, so opening the port, checkDongle and checkKomm can all pass
         ' in one tick.
-        If fmTranferWizzard.fmTimerStatus.Text = "2.1-openPort" Then
-            result = IRDAOpenPort(fmTranferWizzard.fmMyCom.Text)
+        If fmTransferWizzard.fmTimerStatus.Text = "2.1-openPort" Then
+            result = IRDAOpenPort(fmTransferWizzard.fmMyCom.Text)
             If result <> IRDAOK Then
-                fmTranferWizzard.fmIrdaError.Text = result
+                fmTransferWizzard.fmIrdaError.Text = result
             Else
-                fmTranferWizzard.fmTimerStatus.Text = "2.1-checkDongle"
-                fmTranferWizzard.fmCW21OK1.Visible = True
+                fmTransferWizzard.fmTimerStatus.Text = "2.1-checkDongle"
+                fmTransferWizzard.fmCW21OK1.Visible = True
             End If
         End If
-        If fmTranferWizzard.fmTimerStatus.Text = "2.1-checkDongle" Then
-            fmTranferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
-            fmTranferWizzard.fmCW21OK2.Visible = True
+        If fmTransferWizzard.fmTimerStatus.Text = "2.1-checkDongle" Then
+            fmTransferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
+            fmTransferWizzard.fmCW21OK2.Visible = True
         End If
-        If fmTranferWizzard.fmTimerStatus.Text = "2.1-checkKomm" Then
+        If fmTransferWizzard.fmTimerStatus.Text = "2.1-checkKomm" Then
             result = IRDAGetFullID(ShortId, LongId)
             If result <> IRDAOK Then
-                fmTranferWizzard.fmCW21OK3.Visible = False
-                fmTranferWizzard.lbCW21Text6.Text = ""
-                fmTranferWizzard.fmIrdaError.Text = result
+                fmTransferWizzard.fmCW21OK3.Visible = False
+                fmTransferWizzard.lbCW21Text6.Text = ""
+                fmTransferWizzard.fmIrdaError.Text = result
                 ' The status stays at checkKomm, so after closing and reopening the port the
                 ' identification is retried on the next tick.
                 result = IRDAComPortClose()
-                result = IRDAOpenPort(fmTranferWizzard.fmMyCom.Text)
+                result = IRDAOpenPort(fmTransferWizzard.fmMyCom.Text)
                 Exit Sub
             End If
             ' On this failure the port is left open and the status unchanged, so the next tick
             ' retries from identification.
             result = IRDASetID(ShortId)
             If result <> IRDAOK Then
-                fmTranferWizzard.fmIrdaError.Text = result
-                fmTranferWizzard.fmCW21OK3.Visible = False
-                fmTranferWizzard.lbCW21Text6.Text = ""
+                fmTransferWizzard.fmIrdaError.Text = result
+                fmTransferWizzard.fmCW21OK3.Visible = False
+                fmTransferWizzard.lbCW21Text6.Text = ""
                 Exit Sub
             End If
             result = IRDAReadParameter(&H14, FabNoL)
@@ -67,8 +67,8 @@ Partial Public Class Main
             End If
             ' The high word is printed first, each part padded to five digits. Example: FabNoH =
             ' 12, FabNoL = 42 shows "00012 00042".
-            fmTranferWizzard.lbCW21Text6.Text = rm.GetString("lbFabNr") & ": " & Format(FabNoH, "00000")
-            fmTranferWizzard.lbCW21Text6.Text = fmTranferWizzard.lbCW21Text6.Text & " " & Format(FabNoL, "00000")
+            fmTransferWizzard.lbCW21Text6.Text = rm.GetString("lbFabNr") & ": " & Format(FabNoH, "00000")
+            fmTransferWizzard.lbCW21Text6.Text = fmTransferWizzard.lbCW21Text6.Text & " " & Format(FabNoL, "00000")
             result = IRDAReadParameter(27, ElFabNoL)
             If result <> IRDAOK Then
                 GoTo Err2
@@ -77,8 +77,8 @@ Partial Public Class Main
             If result <> IRDAOK Then
                 GoTo Err2
             End If
-            fmTranferWizzard.lbCW21Text6.Text = fmTranferWizzard.lbCW21Text6.Text & vbNewLine & rm.GetString("lbElFabNr") & ": " & Format(ElFabNoH, "00000")
-            fmTranferWizzard.lbCW21Text6.Text = fmTranferWizzard.lbCW21Text6.Text & " " & Format(ElFabNoL, "00000")
+            fmTransferWizzard.lbCW21Text6.Text = fmTransferWizzard.lbCW21Text6.Text & vbNewLine & rm.GetString("lbElFabNr") & ": " & Format(ElFabNoH, "00000")
+            fmTransferWizzard.lbCW21Text6.Text = fmTransferWizzard.lbCW21Text6.Text & " " & Format(ElFabNoL, "00000")
             result = IRDAReadParameter(&H30, ElSerie1)
             If result <> IRDAOK Then
                 GoTo Err
@@ -97,13 +97,13 @@ Partial Public Class Main
             End If
             ' The serial line is shown only when all four parts are nonzero.
             If ElSerie1 <> 0 And ElSerie2 <> 0 And ElSerie3 <> 0 And ElSerie4 <> 0 Then
-                fmTranferWizzard.lbCW21Text6.Text = fmTranferWizzard.lbCW21Text6.Text & vbNewLine & rm.GetString("lbElSerie") & ": " & Hex(ElSerie1) & "-" & Hex(ElSerie2) & "-" & Hex(ElSerie3) & "-" & Hex(ElSerie4)
+                fmTransferWizzard.lbCW21Text6.Text = fmTransferWizzard.lbCW21Text6.Text & vbNewLine & rm.GetString("lbElSerie") & ": " & Hex(ElSerie1) & "-" & Hex(ElSerie2) & "-" & Hex(ElSerie3) & "-" & Hex(ElSerie4)
             End If
             result = IRDAReadValue(&H18, Tmp3)
             If result <> IRDAOK Then
                 GoTo Err
             End If
-            fmTranferWizzard.lbCW21Text6.Text = fmTranferWizzard.lbCW21Text6.Text & vbNewLine & "Firmware: " & FirmwareToString(Tmp3)
+            fmTransferWizzard.lbCW21Text6.Text = fmTransferWizzard.lbCW21Text6.Text & vbNewLine & "Firmware: " & FirmwareToString(Tmp3)
             Firmware = Tmp3
 
             ' A failed read here is tolerated: BFirmware shows as 0, while a failure on the main
@@ -112,71 +112,71 @@ Partial Public Class Main
             If result <> IRDAOK Then
                 Tmp3 = 0
             End If
-            fmTranferWizzard.lbCW21Text6.Text = fmTranferWizzard.lbCW21Text6.Text & vbNewLine & "BFirmware: " & FirmwareToString(Tmp3)
+            fmTransferWizzard.lbCW21Text6.Text = fmTransferWizzard.lbCW21Text6.Text & vbNewLine & "BFirmware: " & FirmwareToString(Tmp3)
             BFirmware = Tmp3
 
-            fmTranferWizzard.fmTimerStatus.Text = "2.1-checkSwitch"
-            fmTranferWizzard.fmCW21OK3.Visible = True
+            fmTransferWizzard.fmTimerStatus.Text = "2.1-checkSwitch"
+            fmTransferWizzard.fmCW21OK3.Visible = True
         End If
-        If fmTranferWizzard.fmTimerStatus.Text = "2.1-checkSwitch" Then
+        If fmTransferWizzard.fmTimerStatus.Text = "2.1-checkSwitch" Then
             result = IRDAReadValue(&H13, Tmp3)
             If result <> IRDAOK Then
-                fmTranferWizzard.fmIrdaError.Text = result
-                fmTranferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
-                fmTranferWizzard.fmCW21OK4.Visible = False
+                fmTransferWizzard.fmIrdaError.Text = result
+                fmTransferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
+                fmTransferWizzard.fmCW21OK4.Visible = False
                 Exit Sub
             End If
             ' "/" gives a Double and Int floors it, taking the high byte. Example: Tmp3 = &H0312
             ' (786) gives 3. Only position 3 lets the wizard go on.
             Switch = Int(Tmp3 / 256)
             If Switch = 3 Then
-                fmTranferWizzard.fmTimerStatus.Text = "2.1-OK"
-                fmTranferWizzard.fmCW21OK4.Visible = True
+                fmTransferWizzard.fmTimerStatus.Text = "2.1-OK"
+                fmTransferWizzard.fmCW21OK4.Visible = True
                 GoTo fm21ok
             End If
-            fmTranferWizzard.fmCW21OK4.Visible = False
+            fmTransferWizzard.fmCW21OK4.Visible = False
 
         End If
 
 fm21ok:
         ' The switch is read again on every tick in this state. If it is moved away from 3 before
         ' the transfer starts, the wizard drops back to checkSwitch.
-        If fmTranferWizzard.fmTimerStatus.Text = "2.1-OK" Then
+        If fmTransferWizzard.fmTimerStatus.Text = "2.1-OK" Then
             result = IRDAReadValue(&H13, Tmp3)
             If result <> IRDAOK Then
-                fmTranferWizzard.fmIrdaError.Text = result
-                fmTranferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
-                fmTranferWizzard.fmCW21OK4.Visible = False
+                fmTransferWizzard.fmIrdaError.Text = result
+                fmTransferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
+                fmTransferWizzard.fmCW21OK4.Visible = False
                 Exit Sub
             End If
             Switch = Int(Tmp3 / 256)
             If Switch <> 3 Then
-                fmTranferWizzard.fmTimerStatus.Text = "2.1-checkSwitch"
+                fmTransferWizzard.fmTimerStatus.Text = "2.1-checkSwitch"
                 Exit Sub
             End If
-            fmTranferWizzard.fmCW21Progress.Value = 0
-            fmTranferWizzard.bCW21Abort.Visible = True
-            fmTranferWizzard.bCW21Abort.Enabled = True
-            fmTranferWizzard.fmCW21Progress.Visible = True
+            fmTransferWizzard.fmCW21Progress.Value = 0
+            fmTransferWizzard.bCW21Abort.Visible = True
+            fmTransferWizzard.bCW21Abort.Enabled = True
+            fmTransferWizzard.fmCW21Progress.Visible = True
             ' TimerIntervallParameter paces the transfer. Every other stage runs at 150 ms.
             MainTimer1.Interval = TimerIntervallParameter
             TransferCount = -1
             TransferQuick = 1
-            fmTranferWizzard.fmTimerStatus.Text = "2.1-Save"
+            fmTransferWizzard.fmTimerStatus.Text = "2.1-Save"
         End If
-        If fmTranferWizzard.fmTimerStatus.Text = "2.1-Save" Then
+        If fmTransferWizzard.fmTimerStatus.Text = "2.1-Save" Then
 
             ' bCW21Abort becoming disabled is the abort signal. The port is then closed and the
             ' wizard closed.
-            If fmTranferWizzard.bCW21Abort.Enabled = True Then
-                If fmTranferWizzard.transferAll.Text <> "1" Then
+            If fmTransferWizzard.bCW21Abort.Enabled = True Then
+                If fmTransferWizzard.transferAll.Text <> "1" Then
                     ' In list mode, transferAll holds up to three-digit indices, each ending in
                     ' ';'. Val stops at the first non-digit. Example "5;20;301;": ticks yield 5,
                     ' 20, 301, then InStr finds no further ';' and the count becomes 300. An entry
                     ' without a trailing ';' is never read.
-                    If InStr(TransferQuick, fmTranferWizzard.transferAll.Text, ";") <> 0 Then
-                        TransferCount = Val(Mid(fmTranferWizzard.transferAll.Text, TransferQuick, 3))
-                        TransferQuick = InStr(TransferQuick, fmTranferWizzard.transferAll.Text, ";") + 1
+                    If InStr(TransferQuick, fmTransferWizzard.transferAll.Text, ";") <> 0 Then
+                        TransferCount = Val(Mid(fmTransferWizzard.transferAll.Text, TransferQuick, 3))
+                        TransferQuick = InStr(TransferQuick, fmTransferWizzard.transferAll.Text, ";") + 1
                     Else
                         TransferCount = 300
                     End If
@@ -188,10 +188,10 @@ fm21ok:
                 ' 300 is the end marker for both list and all mode, so no parameter with index 300
                 ' is transferred by this loop.
                 If TransferCount = 300 Then
-                    fmTranferWizzard.fmCW21Progress.Value = 0
-                    fmTranferWizzard.bCW21Abort.Visible = False
-                    fmTranferWizzard.fmCW21Progress.Visible = False
-                    fmTranferWizzard.fmTimerStatus.Text = "2.1-OK"
+                    fmTransferWizzard.fmCW21Progress.Value = 0
+                    fmTransferWizzard.bCW21Abort.Visible = False
+                    fmTransferWizzard.fmCW21Progress.Visible = False
+                    fmTransferWizzard.fmTimerStatus.Text = "2.1-OK"
                     MainTimer1.Interval = 150
                     ' Firmware is read again here because the branch below depends on it.
                     result = IRDAReadValue(&H18, Firmware)
@@ -247,15 +247,15 @@ fm21ok:
                         pL(99, key) = TmpQuick
                     End If
                     result = IRDAComPortClose()
-                    fmTranferWizzard.fmTimerStatus.Text = ""
-                    fmTranferWizzard.fmCW21OK1.Visible = False
-                    fmTranferWizzard.fmCW21OK2.Visible = False
-                    fmTranferWizzard.fmCW21OK3.Visible = False
-                    fmTranferWizzard.fmCW21OK4.Visible = False
-                    fmTranferWizzard.fmCW21Progress.Visible = False
+                    fmTransferWizzard.fmTimerStatus.Text = ""
+                    fmTransferWizzard.fmCW21OK1.Visible = False
+                    fmTransferWizzard.fmCW21OK2.Visible = False
+                    fmTransferWizzard.fmCW21OK3.Visible = False
+                    fmTransferWizzard.fmCW21OK4.Visible = False
+                    fmTransferWizzard.fmCW21Progress.Visible = False
                     MainTimer1.Interval = 150
-                    fmTranferWizzard.lbCW21Text6.Text = ""
-                    fmTranferWizzard.Close()
+                    fmTransferWizzard.lbCW21Text6.Text = ""
+                    fmTransferWizzard.Close()
                 Else
 
                     ' A read error ends the loop: the status returns to 2.1-OK, which checks the
@@ -264,78 +264,78 @@ fm21ok:
 
                     If result <> IRDAOK Then
                         TransferCount = 0
-                        fmTranferWizzard.fmTimerStatus.Text = "2.1-OK"
-                        fmTranferWizzard.fmCW21Progress.Value = 0
-                        fmTranferWizzard.bCW21Abort.Visible = False
-                        fmTranferWizzard.fmCW21Progress.Visible = False
+                        fmTransferWizzard.fmTimerStatus.Text = "2.1-OK"
+                        fmTransferWizzard.fmCW21Progress.Value = 0
+                        fmTransferWizzard.bCW21Abort.Visible = False
+                        fmTransferWizzard.fmCW21Progress.Visible = False
                         MainTimer1.Interval = 150
                         MsgBox("Communication Error")
                     End If
 
-                    fmTranferWizzard.fmCW21Progress.Value = TransferCount
+                    fmTransferWizzard.fmCW21Progress.Value = TransferCount
 
                 End If
             Else
                 result = IRDAComPortClose()
-                fmTranferWizzard.fmTimerStatus.Text = ""
-                fmTranferWizzard.fmCW21OK1.Visible = False
-                fmTranferWizzard.fmCW21OK2.Visible = False
-                fmTranferWizzard.fmCW21OK3.Visible = False
-                fmTranferWizzard.fmCW21OK4.Visible = False
-                fmTranferWizzard.fmCW21Progress.Visible = False
+                fmTransferWizzard.fmTimerStatus.Text = ""
+                fmTransferWizzard.fmCW21OK1.Visible = False
+                fmTransferWizzard.fmCW21OK2.Visible = False
+                fmTransferWizzard.fmCW21OK3.Visible = False
+                fmTransferWizzard.fmCW21OK4.Visible = False
+                fmTransferWizzard.fmCW21Progress.Visible = False
                 MainTimer1.Interval = 150
-                fmTranferWizzard.lbCW21Text6.Text = ""
-                fmTranferWizzard.Close()
+                fmTransferWizzard.lbCW21Text6.Text = ""
+                fmTransferWizzard.Close()
             End If
             Exit Sub
         End If
-        If fmTranferWizzard.fmTimerStatus.Text = "2.2-openFile" Then
+        If fmTransferWizzard.fmTimerStatus.Text = "2.2-openFile" Then
             'Fabrikationsnr anzeigen
-            fmTranferWizzard.lbCW22Text2.Text = rm.GetString("lbFabNr") & ": " & Format(pL(21, key), "00000")
-            fmTranferWizzard.lbCW22Text2.Text = fmTranferWizzard.lbCW22Text2.Text & " " & Format(pL(20, key), "00000")
-            fmTranferWizzard.lbCW22Text2.Text = fmTranferWizzard.lbCW22Text2.Text & vbNewLine & rm.GetString("lbElFabNr") & ": " & Format(pL(28, key), "00000")
-            fmTranferWizzard.lbCW22Text2.Text = fmTranferWizzard.lbCW22Text2.Text & " " & Format(pL(27, key), "00000")
+            fmTransferWizzard.lbCW22Text2.Text = rm.GetString("lbFabNr") & ": " & Format(pL(21, key), "00000")
+            fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & " " & Format(pL(20, key), "00000")
+            fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & vbNewLine & rm.GetString("lbElFabNr") & ": " & Format(pL(28, key), "00000")
+            fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & " " & Format(pL(27, key), "00000")
             ' The stored serial is shown only when all four slots are nonzero, the same rule used
             ' for the device serial.
             If pL(48, key) <> 0 And pL(49, key) <> 0 And pL(58, key) <> 0 And pL(59, key) <> 0 Then
                 'Seriennummer
-                fmTranferWizzard.lbCW22Text2.Text = fmTranferWizzard.lbCW22Text2.Text & vbNewLine & rm.GetString("lbElSerie") & ": " & Hex(pL(48, key)) & "-" & Hex(pL(49, key)) & "-" & Hex(pL(58, key)) & "-" & Hex(pL(59, key))
+                fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & vbNewLine & rm.GetString("lbElSerie") & ": " & Hex(pL(48, key)) & "-" & Hex(pL(49, key)) & "-" & Hex(pL(58, key)) & "-" & Hex(pL(59, key))
             End If
 
             If pL(301, key) <> 0 Then
-                fmTranferWizzard.lbCW22Text2.Text = fmTranferWizzard.lbCW22Text2.Text & vbNewLine & "Firmware: " & FirmwareToString(pL(301, key))
+                fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & vbNewLine & "Firmware: " & FirmwareToString(pL(301, key))
             End If
 
-            fmTranferWizzard.fmTimerStatus.Text = "2.2-openPort"
+            fmTransferWizzard.fmTimerStatus.Text = "2.2-openPort"
         End If
-        If fmTranferWizzard.fmTimerStatus.Text = "2.2-openPort" Then
-            result = IRDAOpenPort(fmTranferWizzard.fmMyCom.Text)
+        If fmTransferWizzard.fmTimerStatus.Text = "2.2-openPort" Then
+            result = IRDAOpenPort(fmTransferWizzard.fmMyCom.Text)
             If result <> IRDAOK Then
-                fmTranferWizzard.fmIrdaError.Text = result
+                fmTransferWizzard.fmIrdaError.Text = result
             Else
-                fmTranferWizzard.fmTimerStatus.Text = "2.2-checkDongle"
-                fmTranferWizzard.fmCW22OK2.Visible = True
+                fmTransferWizzard.fmTimerStatus.Text = "2.2-checkDongle"
+                fmTransferWizzard.fmCW22OK2.Visible = True
             End If
         End If
-        If fmTranferWizzard.fmTimerStatus.Text = "2.2-checkDongle" Then
-            fmTranferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
-            fmTranferWizzard.fmCW22OK3.Visible = True
+        If fmTransferWizzard.fmTimerStatus.Text = "2.2-checkDongle" Then
+            fmTransferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
+            fmTransferWizzard.fmCW22OK3.Visible = True
         End If
-        If fmTranferWizzard.fmTimerStatus.Text = "2.2-checkKomm" Then
+        If fmTransferWizzard.fmTimerStatus.Text = "2.2-checkKomm" Then
             result = IRDAGetFullID(ShortId, LongId)
             If result <> IRDAOK Then
-                fmTranferWizzard.fmIrdaError.Text = result
-                fmTranferWizzard.fmCW22OK4.Visible = False
-                fmTranferWizzard.lbCW22Text7.Text = ""
+                fmTransferWizzard.fmIrdaError.Text = result
+                fmTransferWizzard.fmCW22OK4.Visible = False
+                fmTransferWizzard.lbCW22Text7.Text = ""
                 result = IRDAComPortClose()
-                result = IRDAOpenPort(fmTranferWizzard.fmMyCom.Text)
+                result = IRDAOpenPort(fmTransferWizzard.fmMyCom.Text)
                 Exit Sub
             End If
             result = IRDASetID(ShortId)
             If result <> IRDAOK Then
-                fmTranferWizzard.fmIrdaError.Text = result
-                fmTranferWizzard.fmCW22OK4.Visible = False
-                fmTranferWizzard.lbCW22Text7.Text = ""
+                fmTransferWizzard.fmIrdaError.Text = result
+                fmTransferWizzard.fmCW22OK4.Visible = False
+                fmTransferWizzard.lbCW22Text7.Text = ""
                 Exit Sub
             End If
             result = IRDAReadParameter(&H14, FabNoL)
@@ -346,8 +346,8 @@ fm21ok:
             If result <> IRDAOK Then
                 GoTo Err2
             End If
-            fmTranferWizzard.lbCW22Text7.Text = rm.GetString("lbFabNr") & ": " & Format(FabNoH, "00000")
-            fmTranferWizzard.lbCW22Text7.Text = fmTranferWizzard.lbCW22Text7.Text & " " & Format(FabNoL, "00000")
+            fmTransferWizzard.lbCW22Text7.Text = rm.GetString("lbFabNr") & ": " & Format(FabNoH, "00000")
+            fmTransferWizzard.lbCW22Text7.Text = fmTransferWizzard.lbCW22Text7.Text & " " & Format(FabNoL, "00000")
             result = IRDAReadParameter(27, ElFabNoL)
             If result <> IRDAOK Then
                 GoTo Err2
@@ -356,8 +356,8 @@ fm21ok:
             If result <> IRDAOK Then
                 GoTo Err2
             End If
-            fmTranferWizzard.lbCW22Text7.Text = fmTranferWizzard.lbCW22Text7.Text & vbNewLine & rm.GetString("lbElFabNr") & ": " & Format(ElFabNoH, "00000")
-            fmTranferWizzard.lbCW22Text7.Text = fmTranferWizzard.lbCW22Text7.Text & " " & Format(ElFabNoL, "00000")
+            fmTransferWizzard.lbCW22Text7.Text = fmTransferWizzard.lbCW22Text7.Text & vbNewLine & rm.GetString("lbElFabNr") & ": " & Format(ElFabNoH, "00000")
+            fmTransferWizzard.lbCW22Text7.Text = fmTransferWizzard.lbCW22Text7.Text & " " & Format(ElFabNoL, "00000")
             result = IRDAReadParameter(&H30, ElSerie1)
             If result <> IRDAOK Then
                 GoTo Err
@@ -375,7 +375,7 @@ fm21ok:
                 GoTo Err
             End If
             If ElSerie1 <> 0 And ElSerie2 <> 0 And ElSerie3 <> 0 And ElSerie4 <> 0 Then
-                fmTranferWizzard.lbCW22Text7.Text = fmTranferWizzard.lbCW22Text7.Text & vbNewLine & rm.GetString("lbElSerie") & ": " & Hex(ElSerie1) & "-" & Hex(ElSerie2) & "-" & Hex(ElSerie3) & "-" & Hex(ElSerie4)
+                fmTransferWizzard.lbCW22Text7.Text = fmTransferWizzard.lbCW22Text7.Text & vbNewLine & rm.GetString("lbElSerie") & ": " & Hex(ElSerie1) & "-" & Hex(ElSerie2) & "-" & Hex(ElSerie3) & "-" & Hex(ElSerie4)
             End If
 
             result = IRDAReadParameter(29, ElCodeL)
@@ -390,17 +390,17 @@ fm21ok:
             If result <> IRDAOK Then
                 GoTo Err2
             End If
-            fmTranferWizzard.lbCW22Text7.Text = fmTranferWizzard.lbCW22Text7.Text & vbNewLine & "Firmware: " & FirmwareToString(Firmware)
+            fmTransferWizzard.lbCW22Text7.Text = fmTransferWizzard.lbCW22Text7.Text & vbNewLine & "Firmware: " & FirmwareToString(Firmware)
             ' Only firmware of 1130 or above can enable fmCW22CB1.
             If Firmware >= 1130 Then
                 'Smartcodes
-                fmTranferWizzard.fmCW22CB1.Enabled = True
+                fmTransferWizzard.fmCW22CB1.Enabled = True
             Else
-                fmTranferWizzard.fmCW22CB1.Enabled = False
+                fmTransferWizzard.fmCW22CB1.Enabled = False
             End If
 
-            fmTranferWizzard.fmTimerStatus.Text = "2.2-checkSwitch"
-            fmTranferWizzard.fmCW22OK4.Visible = True
+            fmTransferWizzard.fmTimerStatus.Text = "2.2-checkSwitch"
+            fmTransferWizzard.fmCW22OK4.Visible = True
             'Smartcode erzeugen
             If pL(97, key) = 0 Then
                 If Firmware < Firmware_Smartcodes Then
@@ -430,7 +430,7 @@ fm21ok:
                     pL(99, key) = Tmp1
                 End If
             End If
-            fmTranferWizzard.lbCW22Text7.Text = fmTranferWizzard.lbCW22Text7.Text & vbNewLine & "SMARTCODE: " & Hex(pL(97, key)) & " " & Hex(pL(98, key)) & " " & Hex(pL(99, key))
+            fmTransferWizzard.lbCW22Text7.Text = fmTransferWizzard.lbCW22Text7.Text & vbNewLine & "SMARTCODE: " & Hex(pL(97, key)) & " " & Hex(pL(98, key)) & " " & Hex(pL(99, key))
             ' After this step pL(0) >= pL(1) when pL(14) is nonzero, and pL(0) <= pL(1) when
             ' pL(14) is zero. Equal values are unaffected.
             If pL(0, key) < pL(1, key) Then
@@ -448,70 +448,70 @@ fm21ok:
             End If
 
         End If
-        If fmTranferWizzard.fmTimerStatus.Text = "2.2-checkSwitch" Then
+        If fmTransferWizzard.fmTimerStatus.Text = "2.2-checkSwitch" Then
             result = IRDAReadValue(&H13, Tmp3)
             If result <> IRDAOK Then
-                fmTranferWizzard.fmIrdaError.Text = result
-                fmTranferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
-                fmTranferWizzard.fmCW22OK5.Visible = False
+                fmTransferWizzard.fmIrdaError.Text = result
+                fmTransferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
+                fmTransferWizzard.fmCW22OK5.Visible = False
                 Exit Sub
             End If
             Switch = Int(Tmp3 / 256)
             If Switch = 3 Then
-                fmTranferWizzard.fmTimerStatus.Text = "2.2-OK"
-                fmTranferWizzard.fmCW22OK5.Visible = True
+                fmTransferWizzard.fmTimerStatus.Text = "2.2-OK"
+                fmTransferWizzard.fmCW22OK5.Visible = True
                 GoTo fm22ok
             End If
-            fmTranferWizzard.fmCW22OK5.Visible = False
+            fmTransferWizzard.fmCW22OK5.Visible = False
 
         End If
 
 fm22ok:
-        If fmTranferWizzard.fmTimerStatus.Text = "2.2-OK" Then
+        If fmTransferWizzard.fmTimerStatus.Text = "2.2-OK" Then
 
             result = IRDAReadValue(&H13, Tmp2)
             If result <> IRDAOK Then
-                fmTranferWizzard.fmIrdaError.Text = result
-                fmTranferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
-                fmTranferWizzard.fmCW22OK4.Visible = False
-                fmTranferWizzard.fmCW22OK5.Visible = False
-                fmTranferWizzard.fmCW22OK6.Visible = False
-                fmTranferWizzard.fmCW22Error1.Visible = False
-                fmTranferWizzard.lbCW22Text9.Text = rm.GetString("lbTW22Text91")
-                fmTranferWizzard.lbCW22Text9.ForeColor = Drawing.Color.Black
+                fmTransferWizzard.fmIrdaError.Text = result
+                fmTransferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
+                fmTransferWizzard.fmCW22OK4.Visible = False
+                fmTransferWizzard.fmCW22OK5.Visible = False
+                fmTransferWizzard.fmCW22OK6.Visible = False
+                fmTransferWizzard.fmCW22Error1.Visible = False
+                fmTransferWizzard.lbCW22Text9.Text = rm.GetString("lbTW22Text91")
+                fmTransferWizzard.lbCW22Text9.ForeColor = Drawing.Color.Black
                 Exit Sub
             End If
             If Int(Tmp2 / 256) <> 3 Then
-                fmTranferWizzard.fmTimerStatus.Text = "2.2-checkSwitch"
-                fmTranferWizzard.fmCW22OK5.Visible = False
-                fmTranferWizzard.fmCW22OK6.Visible = False
-                fmTranferWizzard.fmCW22Error1.Visible = False
-                fmTranferWizzard.lbCW22Text9.Text = rm.GetString("lbTW22Text91")
-                fmTranferWizzard.lbCW22Text9.ForeColor = Drawing.Color.Black
-                fmTranferWizzard.bCW22Save.Visible = False
+                fmTransferWizzard.fmTimerStatus.Text = "2.2-checkSwitch"
+                fmTransferWizzard.fmCW22OK5.Visible = False
+                fmTransferWizzard.fmCW22OK6.Visible = False
+                fmTransferWizzard.fmCW22Error1.Visible = False
+                fmTransferWizzard.lbCW22Text9.Text = rm.GetString("lbTW22Text91")
+                fmTransferWizzard.lbCW22Text9.ForeColor = Drawing.Color.Black
+                fmTransferWizzard.bCW22Save.Visible = False
                 Exit Sub
             End If
             'Daten OK
-            fmTranferWizzard.lbCW22Text10.Text = ""
+            fmTransferWizzard.lbCW22Text10.Text = ""
             If mySmartcodeVisible = 1 Then
-                fmTranferWizzard.lbCW22Text10.Text = fmTranferWizzard.lbCW22Text10.Text & rm.GetString("mySmartcodeVisibleText") & vbNewLine
+                fmTransferWizzard.lbCW22Text10.Text = fmTransferWizzard.lbCW22Text10.Text & rm.GetString("mySmartcodeVisibleText") & vbNewLine
             End If
             If myFabNoVisible = 1 Then
-                fmTranferWizzard.lbCW22Text10.Text = fmTranferWizzard.lbCW22Text10.Text & rm.GetString("myFabNoVisibleText") & vbNewLine
+                fmTransferWizzard.lbCW22Text10.Text = fmTransferWizzard.lbCW22Text10.Text & rm.GetString("myFabNoVisibleText") & vbNewLine
             End If
             If myElFabNoVisible = 1 Then
-                fmTranferWizzard.lbCW22Text10.Text = fmTranferWizzard.lbCW22Text10.Text & rm.GetString("myElFabNoVisibleText") & vbNewLine
+                fmTransferWizzard.lbCW22Text10.Text = fmTransferWizzard.lbCW22Text10.Text & rm.GetString("myElFabNoVisibleText") & vbNewLine
             End If
             If myElCodeVisible = 1 Then
-                fmTranferWizzard.lbCW22Text10.Text = fmTranferWizzard.lbCW22Text10.Text & rm.GetString("myElCodeVisibleText") & vbNewLine
+                fmTransferWizzard.lbCW22Text10.Text = fmTransferWizzard.lbCW22Text10.Text & rm.GetString("myElCodeVisibleText") & vbNewLine
             End If
             If myElSerieVisible = 1 Then
-                fmTranferWizzard.lbCW22Text10.Text = fmTranferWizzard.lbCW22Text10.Text & rm.GetString("myElSerieVisibleText") & vbNewLine
+                fmTransferWizzard.lbCW22Text10.Text = fmTransferWizzard.lbCW22Text10.Text & rm.GetString("myElSerieVisibleText") & vbNewLine
             End If
-            If fmTranferWizzard.lbCW22Text10.Text = "" Then
-                fmTranferWizzard.fmCW22Info.Visible = False
+            If fmTransferWizzard.lbCW22Text10.Text = "" Then
+                fmTransferWizzard.fmCW22Info.Visible = False
             Else
-                fmTranferWizzard.fmCW22Info.Visible = True
+                fmTransferWizzard.fmCW22Info.Visible = True
             End If
 
             ' The file counts as matching when all factory numbers agree and the device serial is
@@ -519,50 +519,50 @@ fm22ok:
             ' disables fmCW22CB1. Through the check before each write, this keeps parameters 0 and
             ' 1 from being written.
             If FabNoL = pL(20, key) And FabNoH = pL(21, key) And ElFabNoL = pL(27, key) And ElFabNoH = pL(28, key) And ((ElSerie1 = 0 And ElSerie2 = 0 And ElSerie3 = 0 And ElSerie4 = 0) Or (ElSerie1 = pL(48, key) And ElSerie2 = pL(49, key) And ElSerie3 = pL(58, key) And ElSerie4 = pL(59, key))) Then
-                fmTranferWizzard.fmCW22OK6.Visible = True
-                fmTranferWizzard.fmCW22Error1.Visible = False
-                fmTranferWizzard.lbCW22Text9.Text = rm.GetString("lbTW22Text92")
-                fmTranferWizzard.fmArt.Text = "2.2"
+                fmTransferWizzard.fmCW22OK6.Visible = True
+                fmTransferWizzard.fmCW22Error1.Visible = False
+                fmTransferWizzard.lbCW22Text9.Text = rm.GetString("lbTW22Text92")
+                fmTransferWizzard.fmArt.Text = "2.2"
                 If Firmware >= 1130 Then
                     'Smartcodes
-                    fmTranferWizzard.fmCW22CB1.Enabled = True
+                    fmTransferWizzard.fmCW22CB1.Enabled = True
                 Else
-                    fmTranferWizzard.fmCW22CB1.Enabled = False
+                    fmTransferWizzard.fmCW22CB1.Enabled = False
                 End If
 
-                fmTranferWizzard.lbCW22Text9.ForeColor = Drawing.Color.Black
+                fmTransferWizzard.lbCW22Text9.ForeColor = Drawing.Color.Black
             Else
-                fmTranferWizzard.fmCW22OK6.Visible = False
-                fmTranferWizzard.fmCW22Error1.Visible = True
-                If fmTranferWizzard.lbCW22Text10.Text = "" Then
-                    fmTranferWizzard.lbCW22Text9.Text = rm.GetString("lbTW22Text93")
+                fmTransferWizzard.fmCW22OK6.Visible = False
+                fmTransferWizzard.fmCW22Error1.Visible = True
+                If fmTransferWizzard.lbCW22Text10.Text = "" Then
+                    fmTransferWizzard.lbCW22Text9.Text = rm.GetString("lbTW22Text93")
                 Else
-                    fmTranferWizzard.lbCW22Text9.Text = rm.GetString("lbTW22Text94")
+                    fmTransferWizzard.lbCW22Text9.Text = rm.GetString("lbTW22Text94")
                 End If
-                fmTranferWizzard.lbCW22Text9.ForeColor = Drawing.Color.Red
-                fmTranferWizzard.fmArt.Text = "2.6"
-                fmTranferWizzard.fmCW22CB1.Enabled = False
+                fmTransferWizzard.lbCW22Text9.ForeColor = Drawing.Color.Red
+                fmTransferWizzard.fmArt.Text = "2.6"
+                fmTransferWizzard.fmCW22CB1.Enabled = False
             End If
-            fmTranferWizzard.bCW22Save.Visible = True
+            fmTransferWizzard.bCW22Save.Visible = True
             TransferCount = -1
             TransferQuick = 1
             ' With a selective list the write starts at once. With "1" the status stays 2.2-OK, so
             ' the switch is polled every tick until something else moves the status on.
-            If fmTranferWizzard.transferAll.Text <> "1" Then
-                fmTranferWizzard.bCW22Abort.Visible = True
-                fmTranferWizzard.bCW22Abort.Enabled = True
-                fmTranferWizzard.fmCW22Progress.Visible = True
-                fmTranferWizzard.fmTimerStatus.Text = "2.2-Save"
-                fmTranferWizzard.fmIrdaError.Text = ""
+            If fmTransferWizzard.transferAll.Text <> "1" Then
+                fmTransferWizzard.bCW22Abort.Visible = True
+                fmTransferWizzard.bCW22Abort.Enabled = True
+                fmTransferWizzard.fmCW22Progress.Visible = True
+                fmTransferWizzard.fmTimerStatus.Text = "2.2-Save"
+                fmTransferWizzard.fmIrdaError.Text = ""
             End If
 
         End If
-        If fmTranferWizzard.fmTimerStatus.Text = "2.2-Save" Then
-            If fmTranferWizzard.bCW22Abort.Enabled = True Then
-                If fmTranferWizzard.transferAll.Text <> "1" Then
-                    If InStr(TransferQuick, fmTranferWizzard.transferAll.Text, ";") <> 0 Then
-                        TransferCount = Val(Mid(fmTranferWizzard.transferAll.Text, TransferQuick, 3))
-                        TransferQuick = InStr(TransferQuick, fmTranferWizzard.transferAll.Text, ";") + 1
+        If fmTransferWizzard.fmTimerStatus.Text = "2.2-Save" Then
+            If fmTransferWizzard.bCW22Abort.Enabled = True Then
+                If fmTransferWizzard.transferAll.Text <> "1" Then
+                    If InStr(TransferQuick, fmTransferWizzard.transferAll.Text, ";") <> 0 Then
+                        TransferCount = Val(Mid(fmTransferWizzard.transferAll.Text, TransferQuick, 3))
+                        TransferQuick = InStr(TransferQuick, fmTransferWizzard.transferAll.Text, ";") + 1
                     Else
                         TransferCount = 300
                     End If
@@ -571,27 +571,27 @@ fm22ok:
                 End If
                 If TransferCount = 300 Then
 
-                    fmTranferWizzard.fmCW22Progress.Value = 0
-                    fmTranferWizzard.bCW22Abort.Visible = False
-                    fmTranferWizzard.fmCW22Progress.Visible = False
-                    fmTranferWizzard.bCW22Save.Visible = False
+                    fmTransferWizzard.fmCW22Progress.Value = 0
+                    fmTransferWizzard.bCW22Abort.Visible = False
+                    fmTransferWizzard.fmCW22Progress.Visible = False
+                    fmTransferWizzard.bCW22Save.Visible = False
                     MainTimer1.Interval = 150
                     result = IRDAComPortClose()
-                    fmTranferWizzard.fmTimerStatus.Text = ""
-                    fmTranferWizzard.fmCW22OK2.Visible = False
-                    fmTranferWizzard.fmCW22OK3.Visible = False
-                    fmTranferWizzard.fmCW22OK4.Visible = False
-                    fmTranferWizzard.fmCW22OK5.Visible = False
-                    fmTranferWizzard.fmCW22OK6.Visible = False
-                    fmTranferWizzard.fmCW22Error1.Visible = False
-                    fmTranferWizzard.fmCW22Info.Visible = False
-                    fmTranferWizzard.lbCW22Text7.Text = ""
-                    fmTranferWizzard.lbCW22Text2.Text = ""
-                    fmTranferWizzard.lbCW22Text10.Text = ""
+                    fmTransferWizzard.fmTimerStatus.Text = ""
+                    fmTransferWizzard.fmCW22OK2.Visible = False
+                    fmTransferWizzard.fmCW22OK3.Visible = False
+                    fmTransferWizzard.fmCW22OK4.Visible = False
+                    fmTransferWizzard.fmCW22OK5.Visible = False
+                    fmTransferWizzard.fmCW22OK6.Visible = False
+                    fmTransferWizzard.fmCW22Error1.Visible = False
+                    fmTransferWizzard.fmCW22Info.Visible = False
+                    fmTransferWizzard.lbCW22Text7.Text = ""
+                    fmTransferWizzard.lbCW22Text2.Text = ""
+                    fmTransferWizzard.lbCW22Text10.Text = ""
                     ' fmIrdaError collects the indices of failed writes as "n;" and is reported
                     ' once, after the last parameter.
-                    If fmTranferWizzard.fmIrdaError.Text <> "" Then MsgBox("Error: Parameter - " & fmTranferWizzard.fmIrdaError.Text & " - could not be set")
-                    fmTranferWizzard.Close()
+                    If fmTransferWizzard.fmIrdaError.Text <> "" Then MsgBox("Error: Parameter - " & fmTransferWizzard.fmIrdaError.Text & " - could not be set")
+                    fmTransferWizzard.Close()
                 Else
 
                     MainTimer1.Interval = TimerIntervallParameter
@@ -599,32 +599,32 @@ fm22ok:
                     ' parameter is written if the ap entry for the current mode allows it (8th
                     ' character of the ConvertDecimalToBinary string in mode 2.2, 4th in mode
                     ' 2.6), or if one of the visibility flags covers that index.
-                    If (fmTranferWizzard.fmArt.Text = "2.2" And Mid(ConvertDecimalToBinary(ap(TransferCount)), 8, 1) = "1") Or fmTranferWizzard.fmArt.Text = "2.6" And Mid(ConvertDecimalToBinary(ap(TransferCount)), 4, 1) = "1" Or mySmartcodeVisible = 1 And (TransferCount = 97 Or TransferCount = 98 Or TransferCount = 99) Or myFabNoVisible = 1 And (TransferCount = 20 Or TransferCount = 21) Or myElFabNoVisible = 1 And (TransferCount = 27 Or TransferCount = 28) Or myElCodeVisible = 1 And (TransferCount = 29 Or TransferCount = 30) Or myElSerieVisible = 1 And (TransferCount = 48 Or TransferCount = 49 Or TransferCount = 58 Or TransferCount = 59) Then
+                    If (fmTransferWizzard.fmArt.Text = "2.2" And Mid(ConvertDecimalToBinary(ap(TransferCount)), 8, 1) = "1") Or fmTransferWizzard.fmArt.Text = "2.6" And Mid(ConvertDecimalToBinary(ap(TransferCount)), 4, 1) = "1" Or mySmartcodeVisible = 1 And (TransferCount = 97 Or TransferCount = 98 Or TransferCount = 99) Or myFabNoVisible = 1 And (TransferCount = 20 Or TransferCount = 21) Or myElFabNoVisible = 1 And (TransferCount = 27 Or TransferCount = 28) Or myElCodeVisible = 1 And (TransferCount = 29 Or TransferCount = 30) Or myElSerieVisible = 1 And (TransferCount = 48 Or TransferCount = 49 Or TransferCount = 58 Or TransferCount = 59) Then
                         ' Parameters 0 and 1 are written only when fmCW22CB1 is both enabled and
                         ' checked. Every index above 1 passes this test.
-                        If (TransferCount = 0 And fmTranferWizzard.fmCW22CB1.Enabled = True And fmTranferWizzard.fmCW22CB1.Checked = True) Or (TransferCount = 1 And fmTranferWizzard.fmCW22CB1.Enabled = True And fmTranferWizzard.fmCW22CB1.Checked = True) Or TransferCount > 1 Then
+                        If (TransferCount = 0 And fmTransferWizzard.fmCW22CB1.Enabled = True And fmTransferWizzard.fmCW22CB1.Checked = True) Or (TransferCount = 1 And fmTransferWizzard.fmCW22CB1.Enabled = True And fmTransferWizzard.fmCW22CB1.Checked = True) Or TransferCount > 1 Then
                             ' Any entry holding &H20000 is skipped and never sent to the device.
                             If pL(TransferCount, key) <> &H20000 Then
                                 result = IRDASetParameter(TransferCount, pL(TransferCount, key))
                                 If result <> IRDAOK Then
-                                    fmTranferWizzard.fmIrdaError.Text = fmTranferWizzard.fmIrdaError.Text & Format(TransferCount, "0") & ";"
+                                    fmTransferWizzard.fmIrdaError.Text = fmTransferWizzard.fmIrdaError.Text & Format(TransferCount, "0") & ";"
                                 End If
                             End If
                         End If
                     End If
                     ' ProgressBar.Value throws ArgumentOutOfRangeException outside
                     ' Minimum..Maximum, so a negative count is never assigned.
-                    If TransferCount >= 0 Then fmTranferWizzard.fmCW22Progress.Value = TransferCount
+                    If TransferCount >= 0 Then fmTransferWizzard.fmCW22Progress.Value = TransferCount
                 End If
             Else
-                fmTranferWizzard.fmCW22Progress.Value = 0
-                fmTranferWizzard.bCW22Abort.Visible = False
-                fmTranferWizzard.bCW22Abort.Enabled = False
-                fmTranferWizzard.fmCW22Progress.Visible = False
-                fmTranferWizzard.fmTimerStatus.Text = "2.2-OK"
+                fmTransferWizzard.fmCW22Progress.Value = 0
+                fmTransferWizzard.bCW22Abort.Visible = False
+                fmTransferWizzard.bCW22Abort.Enabled = False
+                fmTransferWizzard.fmCW22Progress.Visible = False
+                fmTransferWizzard.fmTimerStatus.Text = "2.2-OK"
                 MainTimer1.Interval = 150
                 result = IRDAComPortClose()
-                fmTranferWizzard.Close()
+                fmTransferWizzard.Close()
             End If
             Exit Sub
         End If
@@ -633,20 +633,20 @@ fm22ok:
 Err:
 Err2:
         ' Each flow goes back to its own checkKomm and clears its own identification text.
-        If Strings.Left(fmTranferWizzard.fmTimerStatus.Text, 3) = "2.1" Then
-            fmTranferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
-            fmTranferWizzard.lbCW21Text6.Text = ""
+        If Strings.Left(fmTransferWizzard.fmTimerStatus.Text, 3) = "2.1" Then
+            fmTransferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
+            fmTransferWizzard.lbCW21Text6.Text = ""
         Else
-            fmTranferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
-            fmTranferWizzard.lbCW22Text7.Text = ""
+            fmTransferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
+            fmTransferWizzard.lbCW22Text7.Text = ""
         End If
         ' The count at the time of failure is kept in fmIrdaError before the count is reset.
-        fmTranferWizzard.fmIrdaError.Text = Format(TransferCount, "0")
+        fmTransferWizzard.fmIrdaError.Text = Format(TransferCount, "0")
         TransferCount = 0
-        fmTranferWizzard.fmCW22Progress.Value = 0
-        fmTranferWizzard.bCW22Abort.Visible = False
-        fmTranferWizzard.bCW22Abort.Enabled = False
-        fmTranferWizzard.fmCW22Progress.Visible = False
+        fmTransferWizzard.fmCW22Progress.Value = 0
+        fmTransferWizzard.bCW22Abort.Visible = False
+        fmTransferWizzard.bCW22Abort.Enabled = False
+        fmTransferWizzard.fmCW22Progress.Visible = False
         MainTimer1.Interval = 150
 
     End Sub

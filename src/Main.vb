@@ -62,7 +62,7 @@ Partial Public Class Main
     Private fmHistory As History = New History
     Private fmParameterList As ParameterList = New ParameterList
     Private fmInfo As Info = New Info
-    Private fmTranferWizzard As TransferWizzard = New TransferWizzard
+    Private fmTransferWizzard As TransferWizzard = New TransferWizzard
     '--------------------------------------------------------------------------------------------
     ' Verwaltung für SmartMenuItems
     '--------------------------------------------------------------------------------------------

@@ -21,12 +21,12 @@ Public Class ParameterList
 
     Public Sub Liste(ByVal pL(,) As Integer)
         Dim i As Integer
-        Dim Text As New System.Text.StringBuilder
+        Dim Zeilen As New System.Text.StringBuilder
         Me.Text = New Resources.ResourceManager(GetType(Dictionary)).GetString("lbParameterlist")
         For i = 0 To 300
-            Text.AppendLine(Format(i, "000") & " : " & pL(i, 4))
+            Zeilen.AppendLine(Format(i, "000") & " : " & pL(i, 4))
         Next
-        ParameterText.Text = Text.ToString()
+        ParameterText.Text = Zeilen.ToString()
     End Sub
 
 End Class

@@ -26,14 +26,14 @@ Public Class Print_Parameter
         ' Fixed page position, not relative to the margins.
         Dim x As Single = 150.0F
         Dim y As Single = 50.0F
-        Dim StringFormat As New StringFormat
-        StringFormat.FormatFlags = StringFormatFlags.DirectionVertical
+        Dim _format As New StringFormat
+        _format.FormatFlags = StringFormatFlags.DirectionVertical
 
-        e.Graphics.DrawString(_text, _font, _brush, x, y, StringFormat)
+        e.Graphics.DrawString(_text, _font, _brush, x, y, _format)
         'Dispose own drawing objects; the Graphics object belongs to the print controller
         _font.Dispose()
         _brush.Dispose()
-        StringFormat.Dispose()
+        _format.Dispose()
 
     End Sub
 

@@ -88,20 +88,20 @@ Class serialClass
         ' left open; the next open closes it first.
         If ComPort.CtsHolding = False Or ComPort.DsrHolding = True Then Return errorCodes.NoDongle
 
-        Thread.Sleep(CUInt(10))
+        Thread.Sleep(10)
         ComPort.DtrEnable = True
-        Thread.Sleep(CUInt(10))
+        Thread.Sleep(10)
         ComPort.RtsEnable = False
         If ComPort.CtsHolding = True Or ComPort.DsrHolding = False Then Return errorCodes.NoDongle
 
-        Thread.Sleep(CUInt(10))
+        Thread.Sleep(10)
         ' This NUL byte goes out at 9600, before the switch to 115200.
         ComPort.Write(Constants.vbNullChar)
-        Thread.Sleep(CUInt(10))
+        Thread.Sleep(10)
         'Talk to SMART
         ComPort.BaudRate = 115200
         ComPort.RtsEnable = True
-        Thread.Sleep(CUInt(10))
+        Thread.Sleep(10)
         Dim ferr As errorCodes = TestConnection()
         If ferr = errorCodes.OK Then
             'SMART found
@@ -109,19 +109,19 @@ Class serialClass
         Else
             'Test Older SMART with 9600 Baud
             ComPort.RtsEnable = False
-            Thread.Sleep(CUInt(10))
+            Thread.Sleep(10)
             ' This byte is written while the port is still at 115200; only afterwards does the
             ' rate drop back to 9600 for the second test.
             ComPort.Write(ChrW(6))
-            Thread.Sleep(CUInt(10))
+            Thread.Sleep(10)
             ComPort.RtsEnable = True
-            Thread.Sleep(CUInt(10))
+            Thread.Sleep(10)
             ComPort.BaudRate = 9600
             ferr = TestConnection()
             If ferr = errorCodes.OK Then
                 ' There is a 100 ms pause after a 9600 link is found, before the caller's first
                 ' exchange.
-                Thread.Sleep(CUInt(100))
+                Thread.Sleep(100)
                 Return errorCodes.OK
             Else
                 Return ferr
@@ -169,7 +169,7 @@ Class serialClass
     End Function
     Private Function TestConnection() As errorCodes
         Dim i As Integer
-        Dim devaddrtemp As Integer = 0
+        Dim byteSum As Integer = 0
         Dim SendData(50) As Byte
         Dim RecData(50) As Byte
         Dim RecDataBuffer(50) As Byte
@@ -178,7 +178,7 @@ Class serialClass
         Dim tryCount As Integer = 0
 
         Dim ReadCount As Integer
-        Dim i2 As Integer
+        Dim timeoutCount As Integer
 
         i = 0
         SendData(0) = Convert.ToByte(0) 'Dummy
@@ -190,12 +190,12 @@ Class serialClass
         SendData(6) = Convert.ToByte(6)
 
         While i < 7
-            devaddrtemp = devaddrtemp + Val(SendData(i))
+            byteSum = byteSum + Val(SendData(i))
             i = i + 1
         End While
         ' The sum of 0 through 6 is 21, so the handshake frame goes out as 0,1,2,3,4,5,6,21, using
         ' the same additive checksum as SingleProtocol.
-        SendData(7) = Convert.ToByte(devaddrtemp)
+        SendData(7) = Convert.ToByte(byteSum)
 
         While tryCount < RetryCount
 
@@ -205,12 +205,12 @@ Class serialClass
                 ' Read throws on timeout, which lands in the outer catch; the port is flushed and
                 ' the probe below still runs.
                 ReadCount = ComPort.Read(SendData, 0, 8)
-                i2 = 0
-                While ReadCount < 8 And i2 < 10
-                    Thread.Sleep(CUInt(10))
+                timeoutCount = 0
+                While ReadCount < 8 And timeoutCount < 10
+                    Thread.Sleep(10)
                     ReadCount = ReadCount + ComPort.Read(SendData, ReadCount, 8 - ReadCount)
                     'Increment Timeout Counter
-                    i2 = i2 + 1
+                    timeoutCount = timeoutCount + 1
                 End While
 
                 i = 0
@@ -221,12 +221,12 @@ Class serialClass
 
                 Try 'Read again
                     ReadCount = ComPort.Read(SendData, 0, 8)
-                    i2 = 0
-                    While ReadCount < 8 And i2 < 10
-                        Thread.Sleep(CUInt(10))
+                    timeoutCount = 0
+                    While ReadCount < 8 And timeoutCount < 10
+                        Thread.Sleep(10)
                         ReadCount = ReadCount + ComPort.Read(SendData, ReadCount, 8 - ReadCount)
                         'Increment Timeout Counter
-                        i2 = i2 + 1
+                        timeoutCount = timeoutCount + 1
                     End While
 
                     ' A second 8-byte frame after the first means the link echoes the sent bytes
@@ -278,9 +278,8 @@ Class serialClass
     End Function
     Private Function TestConnectionBT() As errorCodes
         Dim i As Integer
-        Dim i2 As Integer
-        Dim devaddrtemp As Integer = 0
-        Dim checksumm As UShort
+        Dim timeoutCount As Integer
+        Dim crc As UShort
         Dim SendData(50) As Byte
         Dim RecData(50) As Byte
         Dim RecDataBuffer(50) As Byte
@@ -301,9 +300,9 @@ Class serialClass
         SendData(7) = Convert.ToByte(5)
         SendData(8) = Convert.ToByte(6)
 
-        checksumm = Crc16(SendData, 9)
-        SendData(9) = Convert.ToByte(checksumm >> 8)
-        SendData(10) = Convert.ToByte(checksumm And 255)
+        crc = Crc16(SendData, 9)
+        SendData(9) = Convert.ToByte(crc >> 8)
+        SendData(10) = Convert.ToByte(crc And 255)
 
         While tryCount < RetryCount
 
@@ -311,11 +310,11 @@ Class serialClass
                 ComPort.ReadExisting()
                 ComPort.Write(SendData, 0, 11)
                 ReadCount = ComPort.Read(SendData, 0, 11) 'read Header
-                i2 = 0
-                While ReadCount < 11 And i2 < 10
+                timeoutCount = 0
+                While ReadCount < 11 And timeoutCount < 10
                     ReadCount = ReadCount + ComPort.Read(SendData, ReadCount, 11 - ReadCount)
                     'Increment Timeout Counter
-                    i2 = i2 + 1
+                    timeoutCount = timeoutCount + 1
                 End While
             Catch ex As Exception
                 ComPort.ReadExisting()
@@ -397,14 +396,14 @@ Class serialClass
 
         Dim frame As protocol
         Dim ferr As errorCodes
-        Dim val As Integer
+        Dim currentValue As Integer
 
         'Write only if parameterValue different from one read
-        ferr = ParameterRead(parameterNo, val)
+        ferr = ParameterRead(parameterNo, currentValue)
         If ferr = errorCodes.OK Then
             ' Read values lie between 0 and 65535, so a parameterValue outside that range never
             ' compares equal, and the write frames are always sent.
-            If val = parameterValue Then Return errorCodes.OK
+            If currentValue = parameterValue Then Return errorCodes.OK
         Else
             Return ferr
         End If
@@ -593,7 +592,7 @@ Class serialClass
     End Structure
     Private Function FullProtocol(ByRef frame As protocol) As errorCodes
         Dim tryCount As Integer
-        Dim readCommand As Integer = 0
+        Dim expectedReadCommand As Integer = 0
         Dim fret As errorCodes = errorCodes.Err
 
         tryCount = 0
@@ -605,9 +604,9 @@ Class serialClass
                 ' The device answers with the command code Xor &HC0. For example, command 1 comes
                 ' back as &HC1 (193) and command 12 as &HCC. A reply that passes its checksum but
                 ' carries another code counts as a failed try, and the frame is sent again.
-                readCommand = frame.command Xor &H40
-                readCommand = readCommand Xor &H80
-                If readCommand = frame.readCommand Then
+                expectedReadCommand = frame.command Xor &H40
+                expectedReadCommand = expectedReadCommand Xor &H80
+                If expectedReadCommand = frame.readCommand Then
                     'Protocol OK
                     tryCount = 3
                 Else
@@ -639,9 +638,9 @@ Class serialClass
 
     Private Function SingleProtocol(ByRef frame As protocol) As errorCodes
         Dim i As Integer
-        Dim readFlag As Integer
+        Dim byteSum As Integer
         Dim bytesRead As Integer
-        Dim i2 As Integer
+        Dim timeoutCount As Integer
         Dim SendData(50) As Byte
         Dim RecData(50) As Byte
         Dim RecDataBuffer(50) As Byte
@@ -677,13 +676,13 @@ Class serialClass
             i = 0
             ' The checksum is the low byte of the sum of bytes 0 to 6.
             While i <= 6
-                readFlag = readFlag + Val(SendData(i))
+                byteSum = byteSum + Val(SendData(i))
                 i = i + 1
             End While
-            SendData(7) = Convert.ToByte(readFlag And &HFF)
+            SendData(7) = Convert.ToByte(byteSum And &HFF)
             ComPort.Write(SendData, 0, 8)
             'Read Echo
-            Thread.Sleep(CUInt(10))
+            Thread.Sleep(10)
             ' The echo frame is read into SendData and discarded; the answer is the next 8 bytes.
             If iecho = 1 Then
                 bytesRead = 0
@@ -699,10 +698,10 @@ Class serialClass
                     PortRefresh()
                     Return errorCodes.Err
                 End Try
-                i2 = 0
+                timeoutCount = 0
                 ' Only one extra read is made, 10 ms later.
-                While bytesRead < 8 And i2 < 1
-                    Thread.Sleep(CUInt(10))
+                While bytesRead < 8 And timeoutCount < 1
+                    Thread.Sleep(10)
                     Try
                         bytesRead = bytesRead + ComPort.Read(SendData, bytesRead, 8 - bytesRead)
                         Main.LogfileWrite("ReadEcho2: " + bytesRead.ToString)
@@ -711,7 +710,7 @@ Class serialClass
                         Return errorCodes.NoAnswer
                     End Try
                     'Increment Timeout Counter
-                    i2 = i2 + 1
+                    timeoutCount = timeoutCount + 1
                 End While
 
                 i = 0
@@ -722,7 +721,7 @@ Class serialClass
             End If
             bytesRead = 0
 
-            Thread.Sleep(CUInt(10))
+            Thread.Sleep(10)
             Try
                 bytesRead = ComPort.Read(SendData, 0, 8)
                 Main.LogfileWrite("Read1: " + bytesRead.ToString)
@@ -732,9 +731,9 @@ Class serialClass
                 PortRefresh()
                 Return errorCodes.Err
             End Try
-            i2 = 0
-            While bytesRead < 8 And i2 < 1
-                Thread.Sleep(CUInt(10))
+            timeoutCount = 0
+            While bytesRead < 8 And timeoutCount < 1
+                Thread.Sleep(10)
                 Try
                     bytesRead = bytesRead + ComPort.Read(SendData, bytesRead, 8 - bytesRead)
                     Main.LogfileWrite("Read2: " + bytesRead.ToString)
@@ -743,7 +742,7 @@ Class serialClass
                     Return errorCodes.NoAnswer
                 End Try
                 'Increment Timeout Counter
-                i2 = i2 + 1
+                timeoutCount = timeoutCount + 1
             End While
 
             i = 0
@@ -761,16 +760,16 @@ Class serialClass
             frame.checksum = RecDataBuffer(7)
 
             'Calculate Readbus Checksum
-            readFlag = 0
+            byteSum = 0
             i = 0
             While i <= 6
-                readFlag = readFlag + Val(RecDataBuffer(i))
+                byteSum = byteSum + Val(RecDataBuffer(i))
                 i = i + 1
             End While
-            readFlag = readFlag And 255
+            byteSum = byteSum And 255
 
             'Compare Checksums
-            If readFlag = RecDataBuffer(7) Then Return errorCodes.OK
+            If byteSum = RecDataBuffer(7) Then Return errorCodes.OK
             Return errorCodes.ChecksumError
 
         Else
@@ -793,14 +792,14 @@ Class serialClass
             Try
                 ComPort.Write(SendData, 0, 11)
                 bytesRead = ComPort.Read(RecDataBuffer, 0, 11)
-                i2 = 0
+                timeoutCount = 0
                 ' Up to ten more reads, 10 ms apart, collect the rest of an 11-byte reply. A Read
                 ' timeout throws and ends the exchange as NoAnswer.
-                While bytesRead < 11 And i2 < 10
-                    Thread.Sleep(CUInt(10))
+                While bytesRead < 11 And timeoutCount < 10
+                    Thread.Sleep(10)
                     bytesRead = bytesRead + ComPort.Read(RecDataBuffer, bytesRead, 11 - bytesRead)
                     'Increment Timeout Counter
-                    i2 = i2 + 1
+                    timeoutCount = timeoutCount + 1
                 End While
             Catch ex As Exception
                 ComPort.ReadExisting()

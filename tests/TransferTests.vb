@@ -4,7 +4,7 @@ Public Class TransferTests
 
     Private ReadOnly m As Main = Hauptfenster()
     Private ReadOnly smart As Smart = Feld(m, "fmSmart")
-    Private ReadOnly tw As TransferWizzard = Feld(m, "fmTranferWizzard")
+    Private ReadOnly tw As TransferWizzard = Feld(m, "fmTransferWizzard")
     Private ReadOnly Werte() As Integer = Ersatzparameter()
     Private ReadOnly Notbremse As Timer
 

@@ -1,7 +1,7 @@
-' Stand-in for the SMARTCON actuator, the device at the other end of src/SerialClass.vb. It answers
+' Stand-in for the valve actuator, the device at the other end of src/SerialClass.vb. It answers
 ' the IrDA frames (8 bytes: cmd, id, number, value, additive checksum) or, with --bt, the
 ' Bluetooth frames (11 bytes: 2, 128, cmd, id, number, value, CRC-16) on a serial port, normally
-' end B of a socat pty pair (see ../start-actuator.sh; needs LD_PRELOAD=../modemlines .so).
+' end B of a socat pty pair (see ../start-actuator.sh; needs LD_PRELOAD=../modemlines.so).
 ' Aufruf: mono Actuator.exe PORT [--bt] [--switch N] [--params FILE] [--id FULLID]
 Module Program
 
@@ -98,8 +98,8 @@ Module Program
                 Dim f() As Byte = buf.GetRange(0, frameLen).ToArray()
                 If FrameValid(f) Then
                     buf.RemoveRange(0, frameLen)
-                    Dim o As Integer = If(BTActive, 2, 0)
-                    Answer(f(o), 256 * f(o + 3) + f(o + 4), 256 * f(o + 5) + f(o + 6))
+                    Dim offset As Integer = If(BTActive, 2, 0)
+                    Answer(f(offset), 256 * f(offset + 3) + f(offset + 4), 256 * f(offset + 5) + f(offset + 6))
                 Else
                     buf.RemoveAt(0)
                 End If
@@ -146,19 +146,19 @@ Module Program
         End Select
 
         Dim reply(10) As Byte
-        Dim o As Integer = 0
+        Dim offset As Integer = 0
         If BTActive Then
             reply(0) = 2
             reply(1) = 128
-            o = 2
+            offset = 2
         End If
-        reply(o) = (command Xor &HC0) And &HFF
-        reply(o + 1) = ShortId >> 8
-        reply(o + 2) = ShortId And &HFF
-        reply(o + 3) = (rNumber >> 8) And &HFF
-        reply(o + 4) = rNumber And &HFF
-        reply(o + 5) = (rValue >> 8) And &HFF
-        reply(o + 6) = rValue And &HFF
+        reply(offset) = (command Xor &HC0) And &HFF
+        reply(offset + 1) = ShortId >> 8
+        reply(offset + 2) = ShortId And &HFF
+        reply(offset + 3) = (rNumber >> 8) And &HFF
+        reply(offset + 4) = rNumber And &HFF
+        reply(offset + 5) = (rValue >> 8) And &HFF
+        reply(offset + 6) = rValue And &HFF
         If BTActive Then
             Dim crc As UShort = Crc16(reply, 9)
             reply(9) = crc >> 8
