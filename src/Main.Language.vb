@@ -7,10 +7,10 @@ Partial Public Class Main
 
     Private Sub CreateIniFile()
         'Write .Ini-File
-        Dim m_A As StreamWriter
+        Dim IniWriter As StreamWriter
         ' Starts as Nothing so the Finally block can tell whether CreateText failed before a
         ' writer existed.
-        m_A = Nothing
+        IniWriter = Nothing
         ' Strings come from the current UI culture, so the error message follows the language
         ' picked in the menu.
         Dim myResMan As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Dictionary))
@@ -19,33 +19,33 @@ Partial Public Class Main
 
             ' CreateText replaces any existing SMART.INI in the user's local application data
             ' folder, or creates it, and writes one key=value pair per line.
-            m_A = File.CreateText(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\SMART.INI")
+            IniWriter = File.CreateText(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\SMART.INI")
 
-            m_A.WriteLine("sPath=" & myStandardPath)
-            m_A.WriteLine("COM=" & myCOM)
+            IniWriter.WriteLine("sPath=" & myStandardPath)
+            IniWriter.WriteLine("COM=" & myCOM)
             ' Format "0" writes the integer without group separators, so 9600 becomes "9600".
-            m_A.WriteLine("CommSpeed=" & Format(myCommSpeed, "0"))
-            m_A.WriteLine("SerialNo=" & Format(mySerialNo, "0"))
-            m_A.WriteLine("Language=" & myLanguage)
+            IniWriter.WriteLine("CommSpeed=" & Format(myCommSpeed, "0"))
+            IniWriter.WriteLine("SerialNo=" & Format(mySerialNo, "0"))
+            IniWriter.WriteLine("Language=" & myLanguage)
 
-            m_A.WriteLine("xStatus=" & Format(fmStatus.Left, ""), "0")
-            m_A.WriteLine("yStatus=" & Format(fmStatus.Top, ""), "0")
-            m_A.WriteLine("xSmart=" & Format(fmSmart.Left, ""), "0")
-            m_A.WriteLine("ySmart=" & Format(fmSmart.Top, ""), "0")
-            m_A.WriteLine("xHistory=" & Format(fmHistory.Left, ""), "0")
-            m_A.WriteLine("yHistory=" & Format(fmHistory.Top, ""), "0")
-            m_A.WriteLine("xInfo=" & Format(fmInfo.Left, ""), "0")
-            m_A.WriteLine("yInfo=" & Format(fmInfo.Top, ""), "0")
-            m_A.WriteLine("showWizzard=" & Format(showWizzard, ""), "0")
+            IniWriter.WriteLine("xStatus=" & Format(fmStatus.Left, ""), "0")
+            IniWriter.WriteLine("yStatus=" & Format(fmStatus.Top, ""), "0")
+            IniWriter.WriteLine("xSmart=" & Format(fmSmart.Left, ""), "0")
+            IniWriter.WriteLine("ySmart=" & Format(fmSmart.Top, ""), "0")
+            IniWriter.WriteLine("xHistory=" & Format(fmHistory.Left, ""), "0")
+            IniWriter.WriteLine("yHistory=" & Format(fmHistory.Top, ""), "0")
+            IniWriter.WriteLine("xInfo=" & Format(fmInfo.Left, ""), "0")
+            IniWriter.WriteLine("yInfo=" & Format(fmInfo.Top, ""), "0")
+            IniWriter.WriteLine("showWizzard=" & Format(showWizzard, ""), "0")
 
-            m_A.WriteLine("Logfile=" & Format(myLogfile, "0"))
+            IniWriter.WriteLine("Logfile=" & Format(myLogfile, "0"))
             ' Saved as 1 or 0 rather than True/False.
             If comm.BTActive = True Then
-                m_A.WriteLine("BluetoothEnabled=" & Format(1, "0"))
+                IniWriter.WriteLine("BluetoothEnabled=1")
             Else
-                m_A.WriteLine("BluetoothEnabled=" & Format(0, "0"))
+                IniWriter.WriteLine("BluetoothEnabled=0")
             End If
-            m_A.Flush()
+            IniWriter.Flush()
 
 
         Catch
@@ -53,8 +53,8 @@ Partial Public Class Main
             ' written before the failure.
             MsgBox(myResMan.GetString("CreateIniFileError"))
         Finally
-            If Not (m_A Is Nothing) Then
-                m_A.Close()
+            If Not (IniWriter Is Nothing) Then
+                IniWriter.Close()
             End If
         End Try
 

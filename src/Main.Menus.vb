@@ -7,10 +7,9 @@ Partial Public Class Main
 
     Private Sub mPrint_Click(sender As Object, e As EventArgs) Handles mPrint.Click
         Try
-            Dim PrintDialog1 As New PrintDialog()
-            PrintDialog1.Document = PrintDocument1
-            Dim result As System.Windows.Forms.DialogResult = PrintDialog1.ShowDialog()
-            If result = System.Windows.Forms.DialogResult.OK Then
+            Dim myPrintDialog As New PrintDialog()
+            myPrintDialog.Document = PrintDocument1
+            If myPrintDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 ' Form values are taken into set 1 only after the user confirms; Cancel leaves
                 ' everything as it was.
                 FormToParameter(1)
@@ -301,21 +300,21 @@ Partial Public Class Main
 
 #Region "Logfile"
     Public Sub LogfileOpen()
-        Dim ErrorText As New Resources.ResourceManager(GetType(Dictionary))
+        Dim rm As New Resources.ResourceManager(GetType(Dictionary))
 
         If myLogfile = 0 Then
         Else
             Try
                 ' CreateText overwrites an existing log, so each session starts a fresh file in
                 ' the user's application data folder. If this fails, the writer stays Nothing.
-                LogfileStreamWriter = File.CreateText(System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData).ToString() & "\SMARTTOOL.log")
+                LogfileStreamWriter = File.CreateText(System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\SMARTTOOL.log")
                 ' The pattern puts ten-thousandths of a second after the last colon.
                 LogfileStreamWriter.WriteLine(Format(Now, "yyyy.MM.dd HH:mm:ss:ffff") & " : Logfile Created")
                 ' Flushing after every line keeps the entries on disk even if the program ends
                 ' without LogfileClose.
                 LogfileStreamWriter.Flush()
             Catch
-                MsgBox(ErrorText.GetString("CreateLogFileError"))
+                MsgBox(rm.GetString("CreateLogFileError"))
             End Try
         End If
 
@@ -324,8 +323,6 @@ Partial Public Class Main
     '**************************************************************************************
     ' Routinen um LogFiles mit dem StreamWriter zu schreiben oder zu lesen
     Public Sub LogfileWrite(ByVal Info As String)
-        Dim ErrorText As New Resources.ResourceManager(GetType(Dictionary))
-
         If myLogfile = 0 Then
         Else
             Try
@@ -341,8 +338,6 @@ Partial Public Class Main
 
     '**************************************************************************************
     Public Sub LogfileClose()
-        Dim ErrorText As New Resources.ResourceManager(GetType(Dictionary))
-
         If myLogfile = 0 Then
         Else
             Try
@@ -365,18 +360,16 @@ Partial Public Class Main
 
 
     Private Sub mMaxauto_Click(sender As Object, e As EventArgs) Handles mMaxauto.Click, mWizzard.Click
-        Dim fmMaxauto As New Wizzard()
+        Dim fmWizzard As New Wizzard()
 
         ' The wizard gets port and path through its own text boxes before it is shown modally.
-        fmMaxauto.fmmyCom.Text = myCOM
-        fmMaxauto.myStandardPath.Text = myStandardPath
-        fmMaxauto.SetSmartcode.Enabled = (mySmartCodeGenerateVisible = 1)
-        fmMaxauto.ShowDialog()
+        fmWizzard.fmmyCom.Text = myCOM
+        fmWizzard.myStandardPath.Text = myStandardPath
+        fmWizzard.SetSmartcode.Enabled = (mySmartCodeGenerateVisible = 1)
+        fmWizzard.ShowDialog()
     End Sub
 
     Private Sub mOptions_Click(sender As Object, e As EventArgs) Handles mOptions.Click
-        Dim fmSetPara As New SetPara()
-
         ' Port and path go to the default SetPara instance, the same one shown below.
         My.Forms.SetPara.fmSPmyCom.Text = myCOM
         My.Forms.SetPara.mySPStandardPath.Text = myStandardPath

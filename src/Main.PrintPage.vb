@@ -4,7 +4,7 @@ Imports System.Resources
 Imports System.Security.Permissions
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
-#Region "Print Paramterlist"
+#Region "Print Parameterlist"
 
     ''' <summary>
     ''' Draws the whole configuration sheet in one PrintPage call. e.HasMorePages is never set, so
@@ -27,7 +27,7 @@ Partial Public Class Main
         Dim mySrcIndex As Short
         Dim myStartPositionLeft As Single
         Dim myStartPositionValueLeft As Single
-        Dim myStartPositionLeft3 As Single
+        Dim myStartPositionMiddle As Single
         Dim myStartPositionValueRight As Single
         Dim myStartPositionTop As Single
         Dim myStartPositionTopHead As Single
@@ -54,7 +54,7 @@ Partial Public Class Main
             ' The middle of the page, where the divider and the second column start. Int truncates
             ' the half unit on odd widths. Example: a page 827 units wide with Left at 0 gives
             ' Int(413.5) = 413, so the second column labels start at 463 and its values at 633.
-            myStartPositionLeft3 = Int((e.PageBounds.Left + e.PageBounds.Right) / 2)
+            myStartPositionMiddle = Int((e.PageBounds.Left + e.PageBounds.Right) / 2)
             ' The column divider ends here. The date is drawn 50 units lower, so it stays below
             ' the divider.
             myEndPositionBottom = e.PageBounds.Bottom - 100
@@ -331,12 +331,12 @@ Partial Public Class Main
             ' middle, with the same 50, 70 and 220 offsets as the first column. Every row from
             ' here on lands in the right half. The row counter was reset just above, so both
             ' columns share the same vertical grid.
-            myStartPositionLeft = myStartPositionLeft3 + 50
-            myStartPositionValueLeft = myStartPositionLeft3 + 70
-            myStartPositionValueRight = myStartPositionLeft3 + 220
+            myStartPositionLeft = myStartPositionMiddle + 50
+            myStartPositionValueLeft = myStartPositionMiddle + 70
+            myStartPositionValueRight = myStartPositionMiddle + 220
             ' The vertical divider between the two columns runs from the table top down to
             ' myEndPositionBottom.
-            e.Graphics.DrawLine(myPen, myStartPositionLeft3, myStartPositionTopHead, myStartPositionLeft3, myEndPositionBottom)
+            e.Graphics.DrawLine(myPen, myStartPositionMiddle, myStartPositionTopHead, myStartPositionMiddle, myEndPositionBottom)
             ' The counter was reset to 0, and this increment makes the second column's first
             ' heading start one row lower than the first column's first heading.
             mySrcIndex = mySrcIndex + 1

@@ -12,14 +12,14 @@ Partial Public Class Main
         Dim Tmp As Integer
         Dim Tmp1 As Integer
         Dim Tmp2 As Integer
-        Dim Tmp3 As Integer
+        Dim CurrentValue As Integer
         Dim Tmp4 As Integer
         Dim TmpQuick As Integer
         Dim rm As ResourceManager = New ResourceManager(GetType(Dictionary))
-        Dim key As Integer
-        ' key selects the pL column. fmSpalte.Text must convert to Integer, or this assignment
+        Dim Spalte As Integer
+        ' Spalte selects the pL column. fmSpalte.Text must convert to Integer, or this assignment
         ' throws InvalidCastException.
-        key = fmTransferWizzard.fmSpalte.Text
+        Spalte = fmTransferWizzard.fmSpalte.Text
         ' The stages are separate Ifs, not ElseIf. A stage that sets the next status lets that
         ' stage run in the same tick, so opening the port, checkDongle and checkKomm can all pass
         ' in one tick.
@@ -99,36 +99,36 @@ Partial Public Class Main
             If ElSerie1 <> 0 And ElSerie2 <> 0 And ElSerie3 <> 0 And ElSerie4 <> 0 Then
                 fmTransferWizzard.lbCW21Text6.Text = fmTransferWizzard.lbCW21Text6.Text & vbNewLine & rm.GetString("lbElSerie") & ": " & Hex(ElSerie1) & "-" & Hex(ElSerie2) & "-" & Hex(ElSerie3) & "-" & Hex(ElSerie4)
             End If
-            result = IRDAReadValue(&H18, Tmp3)
+            result = IRDAReadValue(&H18, CurrentValue)
             If result <> IRDAOK Then
                 GoTo Err
             End If
-            fmTransferWizzard.lbCW21Text6.Text = fmTransferWizzard.lbCW21Text6.Text & vbNewLine & "Firmware: " & FirmwareToString(Tmp3)
-            Firmware = Tmp3
+            fmTransferWizzard.lbCW21Text6.Text = fmTransferWizzard.lbCW21Text6.Text & vbNewLine & "Firmware: " & FirmwareToString(CurrentValue)
+            Firmware = CurrentValue
 
             ' A failed read here is tolerated: BFirmware shows as 0, while a failure on the main
             ' firmware read goes to Err.
-            result = IRDAReadValue(&H19, Tmp3)
+            result = IRDAReadValue(&H19, CurrentValue)
             If result <> IRDAOK Then
-                Tmp3 = 0
+                CurrentValue = 0
             End If
-            fmTransferWizzard.lbCW21Text6.Text = fmTransferWizzard.lbCW21Text6.Text & vbNewLine & "BFirmware: " & FirmwareToString(Tmp3)
-            BFirmware = Tmp3
+            fmTransferWizzard.lbCW21Text6.Text = fmTransferWizzard.lbCW21Text6.Text & vbNewLine & "BFirmware: " & FirmwareToString(CurrentValue)
+            BFirmware = CurrentValue
 
             fmTransferWizzard.fmTimerStatus.Text = "2.1-checkSwitch"
             fmTransferWizzard.fmCW21OK3.Visible = True
         End If
         If fmTransferWizzard.fmTimerStatus.Text = "2.1-checkSwitch" Then
-            result = IRDAReadValue(&H13, Tmp3)
+            result = IRDAReadValue(&H13, CurrentValue)
             If result <> IRDAOK Then
                 fmTransferWizzard.fmIrdaError.Text = result
                 fmTransferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
                 fmTransferWizzard.fmCW21OK4.Visible = False
                 Exit Sub
             End If
-            ' "/" gives a Double and Int floors it, taking the high byte. Example: Tmp3 = &H0312
+            ' "/" gives a Double and Int floors it, taking the high byte. Example: CurrentValue = &H0312
             ' (786) gives 3. Only position 3 lets the wizard go on.
-            Switch = Int(Tmp3 / 256)
+            Switch = Int(CurrentValue / 256)
             If Switch = 3 Then
                 fmTransferWizzard.fmTimerStatus.Text = "2.1-OK"
                 fmTransferWizzard.fmCW21OK4.Visible = True
@@ -142,14 +142,14 @@ fm21ok:
         ' The switch is read again on every tick in this state. If it is moved away from 3 before
         ' the transfer starts, the wizard drops back to checkSwitch.
         If fmTransferWizzard.fmTimerStatus.Text = "2.1-OK" Then
-            result = IRDAReadValue(&H13, Tmp3)
+            result = IRDAReadValue(&H13, CurrentValue)
             If result <> IRDAOK Then
                 fmTransferWizzard.fmIrdaError.Text = result
                 fmTransferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
                 fmTransferWizzard.fmCW21OK4.Visible = False
                 Exit Sub
             End If
-            Switch = Int(Tmp3 / 256)
+            Switch = Int(CurrentValue / 256)
             If Switch <> 3 Then
                 fmTransferWizzard.fmTimerStatus.Text = "2.1-checkSwitch"
                 Exit Sub
@@ -161,7 +161,7 @@ fm21ok:
             ' TimerIntervallParameter paces the transfer. Every other stage runs at 150 ms.
             MainTimer1.Interval = TimerIntervallParameter
             TransferCount = -1
-            TransferQuick = 1
+            TransferListPos = 1
             fmTransferWizzard.fmTimerStatus.Text = "2.1-Save"
         End If
         If fmTransferWizzard.fmTimerStatus.Text = "2.1-Save" Then
@@ -174,9 +174,9 @@ fm21ok:
                     ' ';'. Val stops at the first non-digit. Example "5;20;301;": ticks yield 5,
                     ' 20, 301, then InStr finds no further ';' and the count becomes 300. An entry
                     ' without a trailing ';' is never read.
-                    If InStr(TransferQuick, fmTransferWizzard.transferAll.Text, ";") <> 0 Then
-                        TransferCount = Val(Mid(fmTransferWizzard.transferAll.Text, TransferQuick, 3))
-                        TransferQuick = InStr(TransferQuick, fmTransferWizzard.transferAll.Text, ";") + 1
+                    If InStr(TransferListPos, fmTransferWizzard.transferAll.Text, ";") <> 0 Then
+                        TransferCount = Val(Mid(fmTransferWizzard.transferAll.Text, TransferListPos, 3))
+                        TransferListPos = InStr(TransferListPos, fmTransferWizzard.transferAll.Text, ";") + 1
                     Else
                         TransferCount = 300
                     End If
@@ -200,29 +200,29 @@ fm21ok:
                     End If
                     ' A new serial code is generated and written only when all four slots are
                     ' zero. A partly filled code is left as it is.
-                    If pL(48, key) = 0 And pL(49, key) = 0 And pL(58, key) = 0 And pL(59, key) = 0 Then
+                    If pL(48, Spalte) = 0 And pL(49, Spalte) = 0 And pL(58, Spalte) = 0 And pL(59, Spalte) = 0 Then
                         'kein seriencode vorhanden
                         Randomize()
                         ' Ranges are &HFF01..&HFFFE for slot 48 and 1..65534 for the others. None
                         ' can be 0, so the four-part serial shown in stage 2.2 appears once it is
                         ' generated.
-                        pL(48, key) = (&HFF00 + (Int((&HFE - 1 + 1) * Rnd()) + 1))
-                        pL(49, key) = Int((&HFFFE - 1 + 1) * Rnd()) + 1
-                        pL(58, key) = Int((&HFFFE - 1 + 1) * Rnd()) + 1
-                        pL(59, key) = Int((&HFFFE - 1 + 1) * Rnd()) + 1
-                        result = IRDASetParameter(48, pL(48, key))
+                        pL(48, Spalte) = (&HFF00 + (Int((&HFE - 1 + 1) * Rnd()) + 1))
+                        pL(49, Spalte) = Int((&HFFFE - 1 + 1) * Rnd()) + 1
+                        pL(58, Spalte) = Int((&HFFFE - 1 + 1) * Rnd()) + 1
+                        pL(59, Spalte) = Int((&HFFFE - 1 + 1) * Rnd()) + 1
+                        result = IRDASetParameter(48, pL(48, Spalte))
                         If result <> IRDAOK Then
                             GoTo Err
                         End If
-                        result = IRDASetParameter(49, pL(49, key))
+                        result = IRDASetParameter(49, pL(49, Spalte))
                         If result <> IRDAOK Then
                             GoTo Err
                         End If
-                        result = IRDASetParameter(58, pL(58, key))
+                        result = IRDASetParameter(58, pL(58, Spalte))
                         If result <> IRDAOK Then
                             GoTo Err
                         End If
-                        result = IRDASetParameter(59, pL(59, key))
+                        result = IRDASetParameter(59, pL(59, Spalte))
                         If result <> IRDAOK Then
                             GoTo Err
                         End If
@@ -231,8 +231,8 @@ fm21ok:
                     If Firmware < Firmware_Smartcodes Then
                         ' For firmware below Firmware_Smartcodes the two bytes are merged into
                         ' slot 98. Example: 98 = &H34, 99 = &H12 gives 98 = &H1234, 99 = 0.
-                        pL(98, key) = pL(98, key) + (pL(99, key) * 256)
-                        pL(99, key) = 0
+                        pL(98, Spalte) = pL(98, Spalte) + (pL(99, Spalte) * 256)
+                        pL(99, Spalte) = 0
                     Else
                         result = IRDAReadValue(&H19, Tmp2)
                         If result <> IRDAOK Then
@@ -242,9 +242,9 @@ fm21ok:
                         If result <> IRDAOK Then
                             GoTo Err
                         End If
-                        pL(97, key) = 0
-                        pL(98, key) = Tmp2
-                        pL(99, key) = TmpQuick
+                        pL(97, Spalte) = 0
+                        pL(98, Spalte) = Tmp2
+                        pL(99, Spalte) = TmpQuick
                     End If
                     result = IRDAComPortClose()
                     fmTransferWizzard.fmTimerStatus.Text = ""
@@ -260,7 +260,7 @@ fm21ok:
 
                     ' A read error ends the loop: the status returns to 2.1-OK, which checks the
                     ' switch again and starts the transfer from -1.
-                    result = IRDAReadParameter(TransferCount, pL(TransferCount, key))
+                    result = IRDAReadParameter(TransferCount, pL(TransferCount, Spalte))
 
                     If result <> IRDAOK Then
                         TransferCount = 0
@@ -291,19 +291,19 @@ fm21ok:
         End If
         If fmTransferWizzard.fmTimerStatus.Text = "2.2-openFile" Then
             'Fabrikationsnr anzeigen
-            fmTransferWizzard.lbCW22Text2.Text = rm.GetString("lbFabNr") & ": " & Format(pL(21, key), "00000")
-            fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & " " & Format(pL(20, key), "00000")
-            fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & vbNewLine & rm.GetString("lbElFabNr") & ": " & Format(pL(28, key), "00000")
-            fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & " " & Format(pL(27, key), "00000")
+            fmTransferWizzard.lbCW22Text2.Text = rm.GetString("lbFabNr") & ": " & Format(pL(21, Spalte), "00000")
+            fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & " " & Format(pL(20, Spalte), "00000")
+            fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & vbNewLine & rm.GetString("lbElFabNr") & ": " & Format(pL(28, Spalte), "00000")
+            fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & " " & Format(pL(27, Spalte), "00000")
             ' The stored serial is shown only when all four slots are nonzero, the same rule used
             ' for the device serial.
-            If pL(48, key) <> 0 And pL(49, key) <> 0 And pL(58, key) <> 0 And pL(59, key) <> 0 Then
+            If pL(48, Spalte) <> 0 And pL(49, Spalte) <> 0 And pL(58, Spalte) <> 0 And pL(59, Spalte) <> 0 Then
                 'Seriennummer
-                fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & vbNewLine & rm.GetString("lbElSerie") & ": " & Hex(pL(48, key)) & "-" & Hex(pL(49, key)) & "-" & Hex(pL(58, key)) & "-" & Hex(pL(59, key))
+                fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & vbNewLine & rm.GetString("lbElSerie") & ": " & Hex(pL(48, Spalte)) & "-" & Hex(pL(49, Spalte)) & "-" & Hex(pL(58, Spalte)) & "-" & Hex(pL(59, Spalte))
             End If
 
-            If pL(301, key) <> 0 Then
-                fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & vbNewLine & "Firmware: " & FirmwareToString(pL(301, key))
+            If pL(301, Spalte) <> 0 Then
+                fmTransferWizzard.lbCW22Text2.Text = fmTransferWizzard.lbCW22Text2.Text & vbNewLine & "Firmware: " & FirmwareToString(pL(301, Spalte))
             End If
 
             fmTransferWizzard.fmTimerStatus.Text = "2.2-openPort"
@@ -402,61 +402,61 @@ fm21ok:
             fmTransferWizzard.fmTimerStatus.Text = "2.2-checkSwitch"
             fmTransferWizzard.fmCW22OK4.Visible = True
             'Smartcode erzeugen
-            If pL(97, key) = 0 Then
+            If pL(97, Spalte) = 0 Then
                 If Firmware < Firmware_Smartcodes Then
-                    If pL(99, key) = 0 Then
-                        pL(97, key) = 0
+                    If pL(99, Spalte) = 0 Then
+                        pL(97, Spalte) = 0
                         ' This reverses the merge done after reading. Example: 98 = &H1234 splits
                         ' into 99 = &H12 and 98 = &H34. It runs only while 99 is still 0, so it
                         ' never splits twice.
-                        pL(99, key) = Int(pL(98, key) / 256)
-                        pL(98, key) = pL(98, key) Mod 256
+                        pL(99, Spalte) = Int(pL(98, Spalte) / 256)
+                        pL(98, Spalte) = pL(98, Spalte) Mod 256
                     End If
                 Else
                     ' The merged 16-bit value from slots 98 and 99 goes in together with slots 29,
                     ' 30 and the four serial slots. The three results replace slots 97 to 99.
-                    SmartcodeNew((pL(98, key) + (pL(99, key) * 256)), 0, pL(29, key), pL(30, key), pL(48, key), pL(49, key), pL(58, key), pL(59, key), Tmp4, Tmp2, Tmp1)
-                    pL(97, key) = Tmp4
-                    pL(98, key) = Tmp2
-                    pL(99, key) = Tmp1
+                    SmartcodeNew((pL(98, Spalte) + (pL(99, Spalte) * 256)), 0, pL(29, Spalte), pL(30, Spalte), pL(48, Spalte), pL(49, Spalte), pL(58, Spalte), pL(59, Spalte), Tmp4, Tmp2, Tmp1)
+                    pL(97, Spalte) = Tmp4
+                    pL(98, Spalte) = Tmp2
+                    pL(99, Spalte) = Tmp1
                 End If
             Else
                 ' When slot 97 is already set and the firmware is newer, slots 97 to 99 are kept
                 ' unchanged.
                 If Firmware < Firmware_Smartcodes Then
-                    SmartcodeOld(pL(97, key), pL(98, key), pL(99, key), pL(29, key), pL(30, key), pL(48, key), pL(49, key), pL(58, key), pL(59, key), Tmp2, Tmp1)
-                    pL(97, key) = 0
-                    pL(98, key) = Tmp2
-                    pL(99, key) = Tmp1
+                    SmartcodeOld(pL(97, Spalte), pL(98, Spalte), pL(99, Spalte), pL(29, Spalte), pL(30, Spalte), pL(48, Spalte), pL(49, Spalte), pL(58, Spalte), pL(59, Spalte), Tmp2, Tmp1)
+                    pL(97, Spalte) = 0
+                    pL(98, Spalte) = Tmp2
+                    pL(99, Spalte) = Tmp1
                 End If
             End If
-            fmTransferWizzard.lbCW22Text7.Text = fmTransferWizzard.lbCW22Text7.Text & vbNewLine & "SMARTCODE: " & Hex(pL(97, key)) & " " & Hex(pL(98, key)) & " " & Hex(pL(99, key))
+            fmTransferWizzard.lbCW22Text7.Text = fmTransferWizzard.lbCW22Text7.Text & vbNewLine & "SMARTCODE: " & Hex(pL(97, Spalte)) & " " & Hex(pL(98, Spalte)) & " " & Hex(pL(99, Spalte))
             ' After this step pL(0) >= pL(1) when pL(14) is nonzero, and pL(0) <= pL(1) when
             ' pL(14) is zero. Equal values are unaffected.
-            If pL(0, key) < pL(1, key) Then
-                If pL(14, key) <> 0 Then
-                    Tmp = pL(1, key)
-                    pL(1, key) = pL(0, key)
-                    pL(0, key) = Tmp
+            If pL(0, Spalte) < pL(1, Spalte) Then
+                If pL(14, Spalte) <> 0 Then
+                    Tmp = pL(1, Spalte)
+                    pL(1, Spalte) = pL(0, Spalte)
+                    pL(0, Spalte) = Tmp
                 End If
             Else
-                If pL(14, key) = 0 Then
-                    Tmp = pL(1, key)
-                    pL(1, key) = pL(0, key)
-                    pL(0, key) = Tmp
+                If pL(14, Spalte) = 0 Then
+                    Tmp = pL(1, Spalte)
+                    pL(1, Spalte) = pL(0, Spalte)
+                    pL(0, Spalte) = Tmp
                 End If
             End If
 
         End If
         If fmTransferWizzard.fmTimerStatus.Text = "2.2-checkSwitch" Then
-            result = IRDAReadValue(&H13, Tmp3)
+            result = IRDAReadValue(&H13, CurrentValue)
             If result <> IRDAOK Then
                 fmTransferWizzard.fmIrdaError.Text = result
                 fmTransferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
                 fmTransferWizzard.fmCW22OK5.Visible = False
                 Exit Sub
             End If
-            Switch = Int(Tmp3 / 256)
+            Switch = Int(CurrentValue / 256)
             If Switch = 3 Then
                 fmTransferWizzard.fmTimerStatus.Text = "2.2-OK"
                 fmTransferWizzard.fmCW22OK5.Visible = True
@@ -518,7 +518,7 @@ fm22ok:
             ' either all zero or equal to the stored one. A mismatch switches to mode 2.6 and
             ' disables fmCW22CB1. Through the check before each write, this keeps parameters 0 and
             ' 1 from being written.
-            If FabNoL = pL(20, key) And FabNoH = pL(21, key) And ElFabNoL = pL(27, key) And ElFabNoH = pL(28, key) And ((ElSerie1 = 0 And ElSerie2 = 0 And ElSerie3 = 0 And ElSerie4 = 0) Or (ElSerie1 = pL(48, key) And ElSerie2 = pL(49, key) And ElSerie3 = pL(58, key) And ElSerie4 = pL(59, key))) Then
+            If FabNoL = pL(20, Spalte) And FabNoH = pL(21, Spalte) And ElFabNoL = pL(27, Spalte) And ElFabNoH = pL(28, Spalte) And ((ElSerie1 = 0 And ElSerie2 = 0 And ElSerie3 = 0 And ElSerie4 = 0) Or (ElSerie1 = pL(48, Spalte) And ElSerie2 = pL(49, Spalte) And ElSerie3 = pL(58, Spalte) And ElSerie4 = pL(59, Spalte))) Then
                 fmTransferWizzard.fmCW22OK6.Visible = True
                 fmTransferWizzard.fmCW22Error1.Visible = False
                 fmTransferWizzard.lbCW22Text9.Text = rm.GetString("lbTW22Text92")
@@ -545,7 +545,7 @@ fm22ok:
             End If
             fmTransferWizzard.bCW22Save.Visible = True
             TransferCount = -1
-            TransferQuick = 1
+            TransferListPos = 1
             ' With a selective list the write starts at once. With "1" the status stays 2.2-OK, so
             ' the switch is polled every tick until something else moves the status on.
             If fmTransferWizzard.transferAll.Text <> "1" Then
@@ -560,9 +560,9 @@ fm22ok:
         If fmTransferWizzard.fmTimerStatus.Text = "2.2-Save" Then
             If fmTransferWizzard.bCW22Abort.Enabled = True Then
                 If fmTransferWizzard.transferAll.Text <> "1" Then
-                    If InStr(TransferQuick, fmTransferWizzard.transferAll.Text, ";") <> 0 Then
-                        TransferCount = Val(Mid(fmTransferWizzard.transferAll.Text, TransferQuick, 3))
-                        TransferQuick = InStr(TransferQuick, fmTransferWizzard.transferAll.Text, ";") + 1
+                    If InStr(TransferListPos, fmTransferWizzard.transferAll.Text, ";") <> 0 Then
+                        TransferCount = Val(Mid(fmTransferWizzard.transferAll.Text, TransferListPos, 3))
+                        TransferListPos = InStr(TransferListPos, fmTransferWizzard.transferAll.Text, ";") + 1
                     Else
                         TransferCount = 300
                     End If
@@ -604,8 +604,8 @@ fm22ok:
                         ' checked. Every index above 1 passes this test.
                         If (TransferCount = 0 And fmTransferWizzard.fmCW22CB1.Enabled = True And fmTransferWizzard.fmCW22CB1.Checked = True) Or (TransferCount = 1 And fmTransferWizzard.fmCW22CB1.Enabled = True And fmTransferWizzard.fmCW22CB1.Checked = True) Or TransferCount > 1 Then
                             ' Any entry holding &H20000 is skipped and never sent to the device.
-                            If pL(TransferCount, key) <> &H20000 Then
-                                result = IRDASetParameter(TransferCount, pL(TransferCount, key))
+                            If pL(TransferCount, Spalte) <> &H20000 Then
+                                result = IRDASetParameter(TransferCount, pL(TransferCount, Spalte))
                                 If result <> IRDAOK Then
                                     fmTransferWizzard.fmIrdaError.Text = fmTransferWizzard.fmIrdaError.Text & Format(TransferCount, "0") & ";"
                                 End If

@@ -6,7 +6,7 @@ Partial Public Class Main
     Inherits Form
 
     Public Sub SetVer()
-        Dim IrDAStreamReader As StreamReader
+        Dim VerStreamReader As StreamReader
         Dim Ver As String
         Dim i, j As Integer
 
@@ -19,11 +19,11 @@ Partial Public Class Main
 
         Loop While (i <= 100)
 
-        IrDAStreamReader = Nothing
+        VerStreamReader = Nothing
         Try
 
-            IrDAStreamReader = File.OpenText("\\fileserver.example\IRDA\SMARTCON_Ver\Ver.dat")
-            Ver = IrDAStreamReader.ReadLine()
+            VerStreamReader = File.OpenText("\\fileserver.example\IRDA\SMARTCON_Ver\Ver.dat")
+            Ver = VerStreamReader.ReadLine()
             i = 0
             j = 1
 
@@ -48,7 +48,7 @@ Partial Public Class Main
                     j = j + 1
                 End If
 
-                Ver = IrDAStreamReader.ReadLine()
+                Ver = VerStreamReader.ReadLine()
 
             End While
         Catch e As Exception
@@ -56,8 +56,8 @@ Partial Public Class Main
             VerID(0) = 0
             VerID(1) = 0
         Finally
-            If (Not (IrDAStreamReader Is Nothing)) Then
-                IrDAStreamReader.Close()
+            If (Not (VerStreamReader Is Nothing)) Then
+                VerStreamReader.Close()
             End If
         End Try
     End Sub
@@ -101,7 +101,6 @@ Partial Public Class Main
 
     Public Function SetParameterToForm(ByVal Feld As Control, ByRef SetToValue As Object)
 
-        Dim CBox As CheckBox
         Dim CmbBox As ComboBox
 
         Dim itemList As New ArrayList
@@ -109,8 +108,7 @@ Partial Public Class Main
         Select Case True
             '*** CheckBox *************
             Case TypeOf Feld Is CheckBox
-                CBox = Feld
-                CBox.Checked = SetToValue
+                CType(Feld, CheckBox).Checked = SetToValue
             Case TypeOf Feld Is NumericUpDown
                 With CType(Feld, NumericUpDown)
                     ' The range is widened first because setting Value outside Minimum or Maximum
@@ -140,8 +138,7 @@ Partial Public Class Main
                     CmbBox.SelectedValue = Int(SetToValue)
                 End If
             Case TypeOf Feld Is TextBox
-                Dim TxtBox = CType(Feld, TextBox)
-                TxtBox.Text = SetToValue
+                CType(Feld, TextBox).Text = SetToValue
         End Select
 
         Return 0

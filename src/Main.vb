@@ -38,7 +38,7 @@ Partial Public Class Main
     Private comm As serialClass = New serialClass
     Private TransferCount As Integer
     Private TransferSpalte As Integer
-    Private TransferQuick As Integer
+    Private TransferListPos As Integer
     Private LongId As Integer
     Private ShortId As Integer
     Private FabNoL As Integer
