@@ -82,11 +82,11 @@ ErrorTimer:
     End Sub
 
     Private Sub AutoDELOffset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoDELOffset.Click
-        Dim tt As Integer
+        Dim Offset As Integer
         ' Left and right auto offset differ only in the parameter, 133 or 134, which is the
         ' same number their Set buttons write.
-        If SetOneValue(7, 133, tt) = IRDAOK Then
-            fmDrehmoOffsetLinks.Text = tt
+        If SetOneValue(7, 133, Offset) = IRDAOK Then
+            fmDrehmoOffsetLinks.Text = Offset
             StateDrehmoOffsetLinks.Text = "OK"
             StateDrehmoOffsetLinks.ForeColor = Color.Blue
         Else
@@ -109,9 +109,9 @@ ErrorTimer:
     End Sub
 
     Private Sub AutoDEROffset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoDEROffset.Click
-        Dim tt As Integer
-        If SetOneValue(7, 134, tt) = IRDAOK Then
-            fmDrehmoOffsetRechts.Text = tt
+        Dim Offset As Integer
+        If SetOneValue(7, 134, Offset) = IRDAOK Then
+            fmDrehmoOffsetRechts.Text = Offset
             StateDrehmoOffsetRechts.Text = "OK"
             StateDrehmoOffsetRechts.ForeColor = Color.Blue
         Else
@@ -162,7 +162,7 @@ ErrorTimer:
     Private Sub SaveParameterToDisk()
         Dim FileWriter As StreamWriter = Nothing
         Dim x As Integer
-        Dim DictionaryString As New System.Resources.ResourceManager(GetType(Dictionary))
+        Dim rm As New System.Resources.ResourceManager(GetType(Dictionary))
         Try
             If myFileName <> "" Then
                 FileWriter = File.CreateText(myFileName)
@@ -200,7 +200,7 @@ ErrorTimer:
                 FileWriter.Flush()
             End If
         Catch eW As Exception
-            MsgBox(DictionaryString.GetString("SafeParameterError") & vbNewLine & vbNewLine & eW.Message)
+            MsgBox(rm.GetString("SafeParameterError") & vbNewLine & vbNewLine & eW.Message)
         Finally
             ' The panels are shown only after the file opens, so they are hidden only in that
             ' case as well.
@@ -233,7 +233,7 @@ ErrorTimer:
 
 
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
-        Dim PI As Integer
+        Dim Wert As Integer
         Dim pPar As Double
         Panel6.Width = 0
         ' Each successful read widens the bar by a fortieth of Panel5.
@@ -247,88 +247,88 @@ ErrorTimer:
         If Main.IRDAGetFullID(ShortID, LongID) <> IRDAOK Then GoTo ErrorGetP
         If Main.IRDASetID(ShortID) <> IRDAOK Then GoTo ErrorGetP
         'fmLimitU und OXOX übergehen
-        If Main.IRDAReadParameter(15, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmLimitM.Text = PI
+        If Main.IRDAReadParameter(15, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmLimitM.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(2, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmMaxMAuf.Text = PI
+        If Main.IRDAReadParameter(2, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmMaxMAuf.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(3, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmMaxMZu.Text = PI
+        If Main.IRDAReadParameter(3, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmMaxMZu.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(133, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmDrehmoOffsetLinks.Text = PI
+        If Main.IRDAReadParameter(133, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmDrehmoOffsetLinks.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(134, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmDrehmoOffsetRechts.Text = PI
+        If Main.IRDAReadParameter(134, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmDrehmoOffsetRechts.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(138, PI) <> IRDAOK Then GoTo ErrorGetP
+        If Main.IRDAReadParameter(138, Wert) <> IRDAOK Then GoTo ErrorGetP
         ' Calibration is stored in hundredths, so 125 shows as 1.25.
-        fmDrehmoKalibLinks.Text = PI / 100
+        fmDrehmoKalibLinks.Text = Wert / 100
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(139, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmDrehmoKalibRechts.Text = PI / 100
+        If Main.IRDAReadParameter(139, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmDrehmoKalibRechts.Text = Wert / 100
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(163, PI) <> IRDAOK Then GoTo ErrorGetP
+        If Main.IRDAReadParameter(163, Wert) <> IRDAOK Then GoTo ErrorGetP
         ' Shown as ConvParamToForm divided by 100, the same scaling the Set buttons use when
         ' they multiply by 100 before ConvFormToParam.
-        fmOut20mAKorr2.Text = Main.ConvParamToForm(PI) / 100
+        fmOut20mAKorr2.Text = Main.ConvParamToForm(Wert) / 100
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(277, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmSRG20mAKorr2.Text = Main.ConvParamToForm(PI) / 100
+        If Main.IRDAReadParameter(277, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmSRG20mAKorr2.Text = Main.ConvParamToForm(Wert) / 100
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(289, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmPID20mAKorr2.Text = Main.ConvParamToForm(PI) / 100
+        If Main.IRDAReadParameter(289, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmPID20mAKorr2.Text = Main.ConvParamToForm(Wert) / 100
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(19, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmSprache.SelectedValue = PI
+        If Main.IRDAReadParameter(19, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmSprache.SelectedValue = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(135, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmInfozeile.Text = PI
+        If Main.IRDAReadParameter(135, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmInfozeile.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(11, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmPotiSinn.Text = PI
+        If Main.IRDAReadParameter(11, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmPotiSinn.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(296, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmLCDKontrast.Text = PI
+        If Main.IRDAReadParameter(296, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmLCDKontrast.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(20, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmFabNrL.Text = PI : Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(21, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmFabNrH.Text = PI : Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(198, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmFabNrCode.SelectedValue = PI : Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(27, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmElFabNrL.Text = PI : Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(28, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmElFabNrH.Text = PI : Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(199, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmElFabNrCode.SelectedValue = PI : Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(29, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmElCodeL.Text = PI : Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(30, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmElCodeH.Text = PI : Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(48, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmElSerie1.Text = PI : Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(49, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmElSerie2.Text = PI : Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(58, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmElSerie3.Text = PI : Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(59, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmElSerie4.Text = PI : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(20, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmFabNrL.Text = Wert : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(21, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmFabNrH.Text = Wert : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(198, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmFabNrCode.SelectedValue = Wert : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(27, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmElFabNrL.Text = Wert : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(28, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmElFabNrH.Text = Wert : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(199, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmElFabNrCode.SelectedValue = Wert : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(29, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmElCodeL.Text = Wert : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(30, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmElCodeH.Text = Wert : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(48, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmElSerie1.Text = Wert : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(49, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmElSerie2.Text = Wert : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(58, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmElSerie3.Text = Wert : Panel6.Width = Panel6.Width + pPar
+        If Main.IRDAReadParameter(59, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmElSerie4.Text = Wert : Panel6.Width = Panel6.Width + pPar
         'Lese Smartcode
         Dim SmartCobuf1, SmartCobuf2, SmartCobuf3 As Integer
         FirmwareVersion = 0
         If Main.IRDAReadValue(24, FirmwareVersion) <> IRDAOK Then GoTo ErrorGetP
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(97, PI) <> IRDAOK Then GoTo ErrorGetP
-        SmartCobuf1 = PI
+        If Main.IRDAReadParameter(97, Wert) <> IRDAOK Then GoTo ErrorGetP
+        SmartCobuf1 = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(98, PI) <> IRDAOK Then GoTo ErrorGetP
-        SmartCobuf2 = PI
+        If Main.IRDAReadParameter(98, Wert) <> IRDAOK Then GoTo ErrorGetP
+        SmartCobuf2 = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(99, PI) <> IRDAOK Then GoTo ErrorGetP
-        SmartCobuf3 = PI
+        If Main.IRDAReadParameter(99, Wert) <> IRDAOK Then GoTo ErrorGetP
+        SmartCobuf3 = Wert
         Panel6.Width = Panel6.Width + pPar
         ' Older firmware takes the code from parameters 98 and 99. Newer firmware replaces
         ' those with values 25 and 26, which do not advance the progress bar.
@@ -336,56 +336,56 @@ ErrorTimer:
             fmSmartcodeLow.Text = SmartCobuf2
             fmSmartcodeHigh.Text = SmartCobuf3
         Else
-            If Main.IRDAReadValue(25, PI) <> IRDAOK Then GoTo ErrorGetP
-            SmartCobuf2 = PI
-            If Main.IRDAReadValue(26, PI) <> IRDAOK Then GoTo ErrorGetP
-            SmartCobuf3 = PI
+            If Main.IRDAReadValue(25, Wert) <> IRDAOK Then GoTo ErrorGetP
+            SmartCobuf2 = Wert
+            If Main.IRDAReadValue(26, Wert) <> IRDAOK Then GoTo ErrorGetP
+            SmartCobuf3 = Wert
             fmSmartcodeLow.Text = SmartCobuf2
             fmSmartcodeHigh.Text = SmartCobuf3
         End If
-        If Main.IRDAReadParameter(131, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmHWConfig.Value = PI
+        If Main.IRDAReadParameter(131, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmHWConfig.Value = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(130, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmBasisConf.Value = PI
+        If Main.IRDAReadParameter(130, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmBasisConf.Value = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(298, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmLCDGain.Text = PI
+        If Main.IRDAReadParameter(298, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmLCDGain.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(47, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmGMRType.Text = PI
+        If Main.IRDAReadParameter(47, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmGMRType.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(136, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmFUnr.Text = PI
+        If Main.IRDAReadParameter(136, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmFUnr.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(297, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmAntriebsnr.Text = PI
+        If Main.IRDAReadParameter(297, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmAntriebsnr.Text = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(87, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmProjekt.SelectedValue = PI
+        If Main.IRDAReadParameter(87, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmProjekt.SelectedValue = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(88, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmProjektSub.SelectedValue = PI
+        If Main.IRDAReadParameter(88, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmProjektSub.SelectedValue = Wert
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(90, PI) <> IRDAOK Then GoTo ErrorGetP
+        If Main.IRDAReadParameter(90, Wert) <> IRDAOK Then GoTo ErrorGetP
         ' The tag text is built from parameters 90 to 95 in this order, so the read order
         ' matters.
-        fmKKS.Text = Main.ConvKKSParamToForm(PI)
+        fmKKS.Text = Main.ConvKKSParamToForm(Wert)
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(91, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmKKS.Text = fmKKS.Text & Main.ConvKKSParamToForm(PI)
+        If Main.IRDAReadParameter(91, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmKKS.Text = fmKKS.Text & Main.ConvKKSParamToForm(Wert)
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(92, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmKKS.Text = fmKKS.Text & Main.ConvKKSParamToForm(PI)
+        If Main.IRDAReadParameter(92, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmKKS.Text = fmKKS.Text & Main.ConvKKSParamToForm(Wert)
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(93, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmKKS.Text = fmKKS.Text & Main.ConvKKSParamToForm(PI)
+        If Main.IRDAReadParameter(93, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmKKS.Text = fmKKS.Text & Main.ConvKKSParamToForm(Wert)
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(94, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmKKS.Text = fmKKS.Text & Main.ConvKKSParamToForm(PI)
+        If Main.IRDAReadParameter(94, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmKKS.Text = fmKKS.Text & Main.ConvKKSParamToForm(Wert)
         Panel6.Width = Panel6.Width + pPar
-        If Main.IRDAReadParameter(95, PI) <> IRDAOK Then GoTo ErrorGetP
-        fmKKS.Text = fmKKS.Text & Main.ConvKKSParamToForm(PI)
+        If Main.IRDAReadParameter(95, Wert) <> IRDAOK Then GoTo ErrorGetP
+        fmKKS.Text = fmKKS.Text & Main.ConvKKSParamToForm(Wert)
         Panel6.Width = Panel6.Width + pPar
         Panel6.Width = 0
         ' Runs only after every field is filled, and after the progress bar is reset.

@@ -37,7 +37,7 @@ Partial Public Class Wizzard
     ''' Projektlisten für fmProjekt (PN(k,0)) und fmProjektSub (PN(k,j>=1)); jede Liste endet an
     ''' einem leeren Eintrag. Die Projektdaten stehen nicht in den Quellen: eine Zeile "Standard".
     ''' </summary>
-    Private Sub SetPP()
+    Private Sub SetPN()
         PN(0, 0) = "Standard"
         PN(0, 1) = "Standard"
         PN(0, 2) = ""
@@ -77,7 +77,7 @@ Partial Public Class Wizzard
         If SmartCodeUpdate = 0 Then SmartcodeCBchange()
     End Sub
 
-    Private Sub fmSmartcode_Leave(sender As Object, e As EventArgs) Handles fmSmartcodeLow.Leave, fmSmartcodeHigh.Leave
+    Private Sub fmSmartcodeLowHigh_Leave(sender As Object, e As EventArgs) Handles fmSmartcodeLow.Leave, fmSmartcodeHigh.Leave
         SmartcodeValuechange()
     End Sub
 
@@ -242,7 +242,7 @@ ErrorSetP:
     ''' Feld zurück auf den Schieber, in Hundertsteln (wie fmDrehmoKalibLinks_ValueChanged). Value
     ''' übernimmt beim Lesen auch getippten Text; Text ist in ValueChanged noch der alte.
     ''' </summary>
-    Private Sub Korr_Leave(sender As Object, e As EventArgs) Handles fmOut20mAKorr2.ValueChanged, fmOut20mAKorr2.Leave, fmDrehmoKalibLinks.Leave, fmDrehmoKalibRechts.Leave
+    Private Sub Korrektur_LeaveOrValueChanged(sender As Object, e As EventArgs) Handles fmOut20mAKorr2.ValueChanged, fmOut20mAKorr2.Leave, fmDrehmoKalibLinks.Leave, fmDrehmoKalibRechts.Leave
         If sender Is fmOut20mAKorr2 Then TrackBar3.Value = fmOut20mAKorr2.Value * 100
         If sender Is fmDrehmoKalibLinks Then TrackBar1.Value = fmDrehmoKalibLinks.Value * 100
         If sender Is fmDrehmoKalibRechts Then TrackBar2.Value = fmDrehmoKalibRechts.Value * 100

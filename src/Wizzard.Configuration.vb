@@ -85,7 +85,6 @@ Partial Public Class Wizzard
     ''' </summary>
     Private Sub Timer_Work_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_Work.Tick
         Dim w As Int32
-        Dim Rm As New ResourceManager(GetType(SMARTTOOL.Dictionary))
 
         fmDLLVersion.Text = SMARTTOOL.Main.IRDADLLVersion
         ' An empty status means the port has not yet been opened successfully, so this is retried

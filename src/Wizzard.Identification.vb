@@ -104,7 +104,6 @@ err:
     Private Sub FillItemsTable1()
         Dim n As Integer
         Dim items As ArrayList
-        Dim rm As Resources.ResourceManager
         Dim tb As TextBox
         Dim cb As ComboBox
         Dim lb As Label
@@ -143,7 +142,6 @@ err:
                     lb.Height = 18
 
                     items = New ArrayList
-                    rm = New System.Resources.ResourceManager(GetType(Dictionary))
 
                     For m = 1 To 100
 
@@ -192,7 +190,6 @@ err:
         Dim n As Integer
         Dim TextIn As String
         Dim sr As StreamReader = Nothing
-        Dim err As Integer = 0
         Dim rm As New System.Resources.ResourceManager(GetType(Dictionary))
 
         fmSerialSMART.Text = fmSerialSMARTStart.Text
@@ -220,7 +217,6 @@ err:
                         Main.VerVal(n) = Mid(TextIn, InStr(1, TextIn, ":") + 2, Len(TextIn) - InStr(1, TextIn, ":") - 1)
                         n = n + 1
                     End If
-                    err = err + 1
 
                     TextIn = sr.ReadLine()
                 End While

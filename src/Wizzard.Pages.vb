@@ -539,8 +539,6 @@ Err2:
     Private Sub FillItemsProjekt(ByVal cmb As ComboBox)
         Dim items As New ArrayList()
         Dim k As Integer
-        Dim RM As Resources.ResourceManager
-        RM = New Resources.ResourceManager(GetType(Dictionary))
 
 
         k = 0
@@ -560,8 +558,6 @@ Err2:
     Private Sub FillItemsProjektSub(ByVal cmb As ComboBox)
         Dim items As New ArrayList()
         Dim k As Integer
-        Dim RM As Resources.ResourceManager
-        RM = New Resources.ResourceManager(GetType(Dictionary))
 
 
         k = 1
@@ -603,7 +599,7 @@ Err2:
         ' Cleared so fmTable1 is filled again on the first visit to TabPage2 or TabPage12.
         openWizzard = 0
 
-        Call SetPP()
+        Call SetPN()
         Call FillItemsLanguage(fmSprache)
         ' Must run before FillItemsProjektSub, which reads fmProjekt.SelectedIndex. Binding a
         ' non-empty list selects index 0.
