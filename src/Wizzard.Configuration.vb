@@ -1,5 +1,3 @@
-Imports System.Resources
-
 Partial Public Class Wizzard
     Inherits System.Windows.Forms.Form
 
